@@ -20,6 +20,20 @@ Public Class MessagePresenter
         ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' Shows a failed call of any service response: its Sonuc's code and message, else the first
+    ''' of HataKodlari, else IslemKodu alone.
+    ''' </summary>
+    Public Sub ShowErrorResponse(ByVal response As Object)
+        If Not response.Sonuc Is Nothing Then
+            ShowErrorMessage(String.Format("Hata Kodu : {0}, Hata Mesajı : {1}", response.Sonuc.HataKodu, response.Sonuc.Mesaj))
+        ElseIf Not response.HataKodlari Is Nothing Then
+            ShowErrorMessage(String.Format("Hata Kodu : {0}, Hata Mesajı : {1}", response.HataKodlari(0).HataKodu, response.HataKodlari(0).Mesaj))
+        Else
+            ShowErrorMessage(response.IslemKodu)
+        End If
+    End Sub
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         ' Hiding ends the modal ShowDialog call and keeps the instance so it can be shown
         ' again.

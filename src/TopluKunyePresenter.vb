@@ -65,7 +65,7 @@ Public Class TopluKunyePresenter
         Me.ShowDialog()
     End Sub
 
-    Private Sub TopluKunyePresenter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TopluKunyePresenter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         dtSorguTarihi.Value = Date.Today.Date
     End Sub
 
