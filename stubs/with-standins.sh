@@ -5,10 +5,17 @@
 set -eu
 here=$(cd "$(dirname "$0")" && pwd)
 export MONO_IOMAP=all
+pids=""
+trap 'kill $pids 2>/dev/null || true' EXIT
 if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:97
   Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
   pids="$!"
 fi
-trap 'kill ${pids:-} 2>/dev/null || true' EXIT
+dotnet build -v q -nologo "$here/SqlServer/SqlServer.vbproj" >/dev/null
+mono "$here/SqlServer/bin/Debug/net48/SqlServer.exe" &
+pids="$pids $!"
+for port in 1433; do
+  for i in $(seq 1 100); do (echo > /dev/tcp/127.0.0.1/$port) 2>/dev/null && break; sleep 0.2; done
+done
 "$@"

@@ -1,0 +1,45 @@
+''' <summary>Bağlan (job 2) and the database helpers, against the SQL Server stand-in.</summary>
+Public Class DatabaseTests
+    <Fact>
+    Public Sub BaglanEnablesTheScreensWhenTheServerAnswers()
+        Using main = MainWindow()
+            main.txt_sqlServer.Text = "(LOCAL)"
+            main.textBoxPassword.Text = "Sifre1"
+            main.Button16.PerformClick()
+            Assert.True(main.GroupControl1.Enabled)
+            Assert.Equal("(LOCAL)", Settings("CONNECT").GetValue("SERVER"))
+            Assert.Equal("Sifre1", Settings("HAL").GetValue("Password"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BaglanShowsBaglantiHatasiWhenNothingAnswers()
+        Using main = MainWindow()
+            main.txt_sqlServer.Text = "127.0.0.1,1"
+            Dim shown As String = Nothing
+            WhenShown("MessageBoxForm", Sub(box)
+                                     shown = MessageText(box)
+                                     box.Close()
+                                 End Sub)
+            main.Button16.PerformClick()
+            Assert.Equal("Bağlantı Hatası", shown)
+            Assert.False(main.GroupControl1.Enabled)
+            Assert.Equal("127.0.0.1,1", Settings("CONNECT").GetValue("SERVER"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub QueryHelpersReadTheShopDatabase()
+        Using main = MainWindow()
+            main.txt_sqlServer.Text = "(LOCAL)"
+            main.Button16.PerformClick()
+        End Using
+        Assert.Equal("1", KeyCode.sorgula_String("SET TRANSACTION ISOLATION LEVEL READ UNCOMMITTED Select nStokID from tbStok Where sKodu = 'DOM001'"))
+        Assert.Null(KeyCode.sorgula_String("Select sKodu from tbStok Where sKodu = 'YOK'"))
+        Assert.Equal(24.9D, KeyCode.sorgula_decimal("SET TRANSACTION ISOLATION LEVEL READ UNCOMMITTED  Select lFiyat from tbStokFiyati Where sFiyatTipi = '1' and nStokID IN (Select nStokID from tbStok Where sKodu = 'DOM001') "))
+        Assert.Equal(0D, KeyCode.sorgula_decimal("Select lFiyat from tbStokFiyati Where nStokID = 99"))
+        Assert.Equal(3L, KeyCode.sorgula_nStokID("Select COUNT(*) from tbStok"))
+        ' A query the server refuses gives 0.
+        Assert.Equal(0L, KeyCode.sorgula_nStokID("Select COUNT(*) from tbYok"))
+    End Sub
+End Class
