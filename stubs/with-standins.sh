@@ -12,10 +12,12 @@ if [ -z "${DISPLAY:-}" ]; then
   Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
   pids="$!"
 fi
-dotnet build -v q -nologo "$here/SqlServer/SqlServer.vbproj" >/dev/null
-mono "$here/SqlServer/bin/Debug/net48/SqlServer.exe" &
-pids="$pids $!"
-for port in 1433; do
+for standin in SqlServer Registry; do
+  dotnet build -v q -nologo "$here/$standin/$standin.vbproj" >/dev/null
+  mono "$here/$standin/bin/Debug/net48/$standin.exe" &
+  pids="$pids $!"
+done
+for port in 1433 8734; do
   for i in $(seq 1 100); do (echo > /dev/tcp/127.0.0.1/$port) 2>/dev/null && break; sleep 0.2; done
 done
 "$@"

@@ -5,6 +5,10 @@
 ''' loops, hands the next window that opens to the action that deals with it.
 ''' </summary>
 Module Ui
+    Sub New()
+        Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
+    End Sub
+
     ''' <summary>Runs act on the first open window of that title (or type name) to appear.</summary>
     Public Sub WhenShown(title As String, act As Action(Of Form))
         Dim known = Application.OpenForms.Cast(Of Form).ToList
@@ -21,9 +25,47 @@ Module Ui
         timer.Start()
     End Sub
 
+    ''' <summary>
+    ''' Clicks a button that opens a window of type T, runs act on that window, closes it and
+    ''' rethrows what act threw.
+    ''' </summary>
+    Public Sub Use(Of T As Form)(button As Button, act As Action(Of T))
+        Dim shown As Form = Nothing
+        Dim failure As Exception = Nothing
+        WhenShown(GetType(T).Name, Sub(f)
+                                       shown = f
+                                       Try
+                                           act(DirectCast(f, T))
+                                       Catch ex As Exception
+                                           failure = ex
+                                       End Try
+                                       f.Close()
+                                   End Sub)
+        button.PerformClick()
+        If shown IsNot Nothing Then shown.Dispose()
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+        Assert.NotNull(shown)
+    End Sub
+
+    ''' <summary>Clicks a button and returns the text of the message box or MessagePresenter it opens.</summary>
+    Public Function Message(button As Button, Optional window As String = "MessageBoxForm") As String
+        Dim text As String = Nothing
+        WhenShown(window, Sub(shown)
+                              text = If(window = "MessageBoxForm", MessageText(shown), Box(shown, "txtMessage").Text)
+                              shown.Close()
+                          End Sub)
+        button.PerformClick()
+        Return text
+    End Function
+
     ''' <summary>The text of a message box (Mono's MessageBoxForm).</summary>
-    Public Function MessageText(box As Form) As String
-        Return CStr(box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+    Public Function MessageText(shown As Form) As String
+        Return CStr(shown.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(shown))
+    End Function
+
+    ''' <summary>A control of a window by its name.</summary>
+    Public Function Box(window As Form, name As String) As Control
+        Return window.Controls.Find(name, True)(0)
     End Function
 
     ''' <summary>Shows the main window as the program does, and lets its Load run.</summary>
@@ -31,6 +73,17 @@ Module Ui
         Dim main As New WSBildirim
         main.Show()
         Application.DoEvents()
+        Return main
+    End Function
+
+    ''' <summary>The main window after Bağlan, with the registry stand-in's user and the SQL Server stand-in.</summary>
+    Public Function SignedIn() As WSBildirim
+        Settings("HAL").SetValue("UserName", "11111111111")
+        Settings("HAL").SetValue("Password", "Sifre1")
+        Settings("HAL").SetValue("ServicePassword", "Kod1")
+        Dim main = MainWindow()
+        main.txt_sqlServer.Text = "(LOCAL)"
+        main.Button16.PerformClick()
         Return main
     End Function
 
