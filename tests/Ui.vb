@@ -7,6 +7,7 @@
 Module Ui
     Sub New()
         Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
+        WindowsFormsSynchronizationContext.AutoInstall = False
     End Sub
 
     ''' <summary>Runs act on the first open window of that title (or type name) to appear.</summary>

@@ -8,84 +8,24 @@ Imports G = ELVEDOR.JALTAZO.Bildirim.TestApp.GenelServiceReference
 Imports U = ELVEDOR.JALTAZO.Bildirim.TestApp.UrunServiceReference
 
 Module Program
-    Private service As RegistryService
-    Private operations As Dictionary(Of String, Reflection.MethodInfo)
-
+    ''' <summary>
+    ''' Serves one RegistryService through a ServiceHost for each contract, at the addresses the
+    ''' program's App.config names (http://127.0.0.1:Port/BildirimService.svc and so on).
+    ''' </summary>
     Sub Main()
         Dim data = XDocument.Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, ConfigurationManager.AppSettings("DataFile"))).Root
-        service = New RegistryService(data)
-        operations = {GetType(B.IBildirimService), GetType(G.IGenelService), GetType(U.IUrunService)}.SelectMany(Function(c) c.GetMethods).ToDictionary(Function(m) m.Name)
-        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, CInt(ConfigurationManager.AppSettings("Port")))
-        listener.Start()
+        Dim service As New RegistryService(data)
+        For Each contract In {GetType(B.IBildirimService), GetType(G.IGenelService), GetType(U.IUrunService)}
+            Dim host As New ServiceHost(service, New Uri("http://127.0.0.1:" & ConfigurationManager.AppSettings("Port") & "/" & contract.Name.Substring(1) & ".svc"))
+            host.AddServiceEndpoint(contract, New BasicHttpBinding With {.MaxReceivedMessageSize = 10485760}, "")
+            host.Open()
+        Next
         Console.WriteLine("Registry stand-in listening on 127.0.0.1:" & ConfigurationManager.AppSettings("Port"))
-        Do
-            Dim client = listener.AcceptTcpClient()
-            Threading.ThreadPool.QueueUserWorkItem(Sub() Answer(client))
-        Loop
-    End Sub
-
-    ''' <summary>
-    ''' Answers one SOAP call over HTTP 1.0 and closes the connection: the SOAPAction names the
-    ''' contracts' operation, whose request and reply the program's own message contracts read and
-    ''' write. (Mono's client waits on "Expect: 100-continue" with an HTTP 1.1 server, and now and
-    ''' then misses the answer.)
-    ''' </summary>
-    Private Sub Answer(client As Net.Sockets.TcpClient)
-        Using client
-            Try
-                Dim stream = client.GetStream()
-                    Dim headers As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-                    Do
-                        Dim line = ReadLine(stream)
-                        If line Is Nothing Then Return
-                        If line = "" Then Exit Do
-                        Dim colon = line.IndexOf(":"c)
-                        If colon > 0 Then headers(line.Substring(0, colon).Trim) = line.Substring(colon + 1).Trim
-                    Loop
-                    Dim length As String = Nothing
-                    Dim body(If(headers.TryGetValue("Content-Length", length), CInt(length), 0) - 1) As Byte
-                    Dim read = 0
-                    While read < body.Length
-                        read += stream.Read(body, read, body.Length - read)
-                    End While
-                    Dim status = "200 OK"
-                    Dim reply As New IO.MemoryStream
-                    Try
-                        Dim action = headers("SOAPAction").Trim(""""c)
-                        Dim operation = operations(action.Substring(action.LastIndexOf("/"c) + 1))
-                        Dim request = Channels.Message.CreateMessage(Xml.XmlReader.Create(New IO.MemoryStream(body)), Integer.MaxValue, Channels.MessageVersion.Soap11)
-                        Dim argument = Description.TypedMessageConverter.Create(operation.GetParameters(0).ParameterType, action).FromMessage(request)
-                        Dim answer = Description.TypedMessageConverter.Create(operation.ReturnType, action & "Response").ToMessage(operation.Invoke(service, {argument}), Channels.MessageVersion.Soap11)
-                        Using writer = Xml.XmlWriter.Create(reply, New Xml.XmlWriterSettings With {.Encoding = New Text.UTF8Encoding(False)})
-                            answer.WriteMessage(writer)
-                        End Using
-                    Catch ex As Exception
-                        Console.WriteLine(ex)
-                        status = "500 Internal Server Error"
-                    End Try
-                    Write(stream, "HTTP/1.0 " & status & vbCrLf & "Content-Type: text/xml; charset=utf-8" & vbCrLf & "Content-Length: " & reply.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
-                    reply.WriteTo(stream)
-            Catch ex As IO.IOException
-            End Try
-        End Using
-    End Sub
-
-    Private Function ReadLine(stream As IO.Stream) As String
-        Dim line As New Text.StringBuilder
-        Do
-            Dim c = stream.ReadByte()
-            If c < 0 Then Return Nothing
-            If c = 10 Then Return line.ToString.TrimEnd(ChrW(13))
-            line.Append(ChrW(c))
-        Loop
-    End Function
-
-    Private Sub Write(stream As IO.Stream, message As String)
-        Dim bytes = System.Text.Encoding.ASCII.GetBytes(message)
-        stream.Write(bytes, 0, bytes.Length)
+        Threading.Thread.Sleep(Threading.Timeout.Infinite)
     End Sub
 End Module
 
+<ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single)>
 Public Class RegistryService
     Implements B.IBildirimService, G.IGenelService, U.IUrunService
 
