@@ -588,7 +588,7 @@ Partial Class BildirimSorguPresenter
         Me.colMalinEskiFiyati.Caption = "Eski Fiyat"
         Me.colMalinEskiFiyati.DisplayFormat.FormatString = "#,#.###"
         Me.colMalinEskiFiyati.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.colMalinEskiFiyati.FieldName = "MalisEskiFiyati"
+        Me.colMalinEskiFiyati.FieldName = "MalinEskiFiyati"
         Me.colMalinEskiFiyati.Name = "colMalinEskiFiyati"
         Me.colMalinEskiFiyati.Visible = True
         Me.colMalinEskiFiyati.VisibleIndex = 7

@@ -1059,7 +1059,7 @@ Public Class BildirimSorguPresenter
                 ptr = GridView1.GetDataRow(nSatirIndex)
             End If
 
-            If Trim(ptr("MalinKodu")) <> "" Then
+            If Trim(ptr("MalinKodu").ToString) <> "" Then
 
                 ' A zero count takes the insert path and any other count the update path. Either
                 ' way, the price is then read again for the new code.

@@ -138,6 +138,8 @@ Namespace DevExpress.XtraGrid
         Friend Sub Refresh_()
             If MainView Is Nothing Then Return
             MultiSelect = MainView.OptionsSelection.MultiSelect
+            ' Unbound first: Mono's grid rebinds on each added column and keeps the old current row.
+            MyBase.DataSource = Nothing
             Columns.Clear()
             For Each column In MainView.Columns.Where(Function(c) c.VisibleIndex >= 0).OrderBy(Function(c) c.VisibleIndex)
                 Dim shown As New DataGridViewTextBoxColumn With {
@@ -158,10 +160,18 @@ Namespace DevExpress.XtraGrid
             End If
         End Sub
 
+        ''' <summary>Set while CellValueChanged runs: Mono's grid reports the edit again when a handler ends it.</summary>
+        Private m_Raising As Boolean
+
         Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
             MyBase.OnCellValueChanged(e)
-            If IsCurrentCellInEditMode AndAlso MainView IsNot Nothing AndAlso e.RowIndex >= 0 Then
-                MainView.RaiseCellValueChanged(e.RowIndex, DirectCast(Columns(e.ColumnIndex).Tag, Columns.GridColumn), CurrentCell.EditedFormattedValue)
+            If Not m_Raising AndAlso IsCurrentCellInEditMode AndAlso MainView IsNot Nothing AndAlso e.RowIndex >= 0 Then
+                m_Raising = True
+                Try
+                    MainView.RaiseCellValueChanged(e.RowIndex, DirectCast(Columns(e.ColumnIndex).Tag, Columns.GridColumn), CurrentCell.EditedFormattedValue)
+                Finally
+                    m_Raising = False
+                End Try
             End If
         End Sub
     End Class
@@ -389,7 +399,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public Function GetSelectedRows() As Integer()
             If GridControl Is Nothing Then Return New Integer() {}
-            Return GridControl.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.Index).ToArray()
+            Dim rows = GridControl.SelectedCells.Cast(Of DataGridViewCell).Select(Function(c) c.RowIndex).Concat(GridControl.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.Index))
+            If FocusedRowHandle >= 0 Then rows = rows.Concat({FocusedRowHandle})
+            Return rows.Distinct.ToArray()
         End Function
 
         Public Function GetDataRow(rowHandle As Integer) As DataRow

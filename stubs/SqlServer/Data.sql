@@ -6,3 +6,5 @@ INSERT INTO tbStokFiyati (nStokID, sFiyatTipi, lFiyat) VALUES (1, '1', 24.90);
 INSERT INTO tbStokFiyati (nStokID, sFiyatTipi, lFiyat) VALUES (1, '2', 22.50);
 INSERT INTO tbStokFiyati (nStokID, sFiyatTipi, lFiyat) VALUES (2, '1', 39.75);
 INSERT INTO tbStokFiyati (nStokID, sFiyatTipi, lFiyat) VALUES (3, '1', 18.00);
+-- The user's product mapping for DOMATES SALKIM (the registry stand-in's user 11111111111).
+INSERT INTO tbEFaturaKodlama (sVergiNo, sKodu, sModel) VALUES ('11111111111', 'DOMATES|SALKIM', 'DOM001');
