@@ -10,14 +10,14 @@ Module Ui
         WindowsFormsSynchronizationContext.AutoInstall = False
     End Sub
 
-    ''' <summary>Runs act on the first open window of that title (or type name) to appear.</summary>
+    ''' <summary>Runs act on the first open window of that title (or name, or type name) to appear.</summary>
     Public Sub WhenShown(title As String, act As Action(Of Form))
         Dim known = Application.OpenForms.Cast(Of Form).ToList
         Dim timer As New Timer With {.Interval = 200}
         Dim tries = 0
         AddHandler timer.Tick, Sub()
                                    tries += 1
-                                   Dim shown = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not known.Contains(f) AndAlso f.Visible AndAlso (f.Text = title OrElse f.GetType.Name = title))
+                                   Dim shown = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not known.Contains(f) AndAlso f.Visible AndAlso (f.Text = title OrElse f.Name = title OrElse f.GetType.Name = title))
                                    If shown Is Nothing AndAlso tries < 300 Then Return
                                    timer.Stop()
                                    timer.Dispose()
@@ -59,6 +59,27 @@ Module Ui
         Return text
     End Function
 
+    ''' <summary>
+    ''' Clicks a button and answers the message boxes it opens in turn, each with the button of
+    ''' that caption ("Yes", "No", "OK"); returns their texts.
+    ''' </summary>
+    Public Function Replies(button As Button, ParamArray answers() As String) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim answerNext As Action = Nothing
+        answerNext = Sub()
+                         If texts.Count = answers.Length Then Return
+                         WhenShown("MessageBoxForm", Sub(shown)
+                                                         texts.Add(MessageText(shown))
+                                                         Dim reply = answers(texts.Count - 1)
+                                                         answerNext()
+                                                         shown.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = reply).PerformClick()
+                                                     End Sub)
+                     End Sub
+        answerNext()
+        button.PerformClick()
+        Return texts
+    End Function
+
     ''' <summary>The text of a message box (Mono's MessageBoxForm).</summary>
     Public Function MessageText(shown As Form) As String
         Return CStr(shown.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(shown))
@@ -78,10 +99,10 @@ Module Ui
     End Function
 
     ''' <summary>The main window after Bağlan, with the registry stand-in's user and the SQL Server stand-in.</summary>
-    Public Function SignedIn() As WSBildirim
-        Settings("HAL").SetValue("UserName", "11111111111")
-        Settings("HAL").SetValue("Password", "Sifre1")
-        Settings("HAL").SetValue("ServicePassword", "Kod1")
+    Public Function SignedIn(Optional userName As String = "11111111111", Optional password As String = "Sifre1", Optional servicePassword As String = "Kod1") As WSBildirim
+        Settings("HAL").SetValue("UserName", userName)
+        Settings("HAL").SetValue("Password", password)
+        Settings("HAL").SetValue("ServicePassword", servicePassword)
         Dim main = MainWindow()
         main.txt_sqlServer.Text = "(LOCAL)"
         main.Button16.PerformClick()

@@ -1,0 +1,126 @@
+''' <summary>
+''' Dağıt, Bildirim Yap, Nihai Tüketim codes and prices, code edits and the label preview (jobs 7
+''' and 9 to 12), against both stand-ins. The künyeler recorded from belong to the registry
+''' stand-in's second user, so that the other tests' queries stay as they are.
+''' </summary>
+Public Class NotificationTests
+    Private Function Owner() As WSBildirim
+        Return SignedIn("55555555555", "Sifre5", "Kod5")
+    End Function
+
+    Private Sub Query(f As BildirimSorguPresenter, kunyeNo As Long)
+        f.nmKunyeNo.Value = kunyeNo
+        f.btnSorgula.PerformClick()
+    End Sub
+
+    ''' <summary>Types a value into a grid cell as a user does.</summary>
+    Private Sub Edit(grid As DataGridView, column As String, text As String)
+        grid.CurrentCell = grid.Rows(0).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+    End Sub
+
+    <Fact>
+    Public Sub DagitSpreadsTheRemainingQuantityAndGivesTheRoundingRemainderToOneBranch()
+        Using main = Owner()
+            Use(Of BildirimSorguPresenter)(main.btnBildirimSorgula, Sub(f)
+                                                                       Query(f, 2026000201)
+                                                                       Assert.False(f.Button2.Enabled)
+                                                                       Assert.Equal({"Kalan Miktarları Şubelere Dağıtmak İstediğinize Emin misiniz...?", "İşlem Tamamlandı"}, Replies(f.Button1, "Yes", "OK"))
+                                                                       Dim row = f.GridView1.GetDataRow(0)
+                                                                       Assert.Equal({33.333, 33.334, 33.333}, {"201", "202", "203"}.Select(Function(c) Math.Round(CDbl(row(c)), 3)))
+                                                                       Assert.True(f.Button2.Enabled)
+                                                                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BildirimYapNeedsAPlateThenRecordsEachBranchAndQueriesAgain()
+        Using main = Owner()
+            Use(Of BildirimSorguPresenter)(main.btnBildirimSorgula, Sub(f)
+                                                                       Query(f, 2026000202)
+                                                                       Replies(f.Button1, "Yes", "OK")
+                                                                       f.txt_sPlakaNo.Text = " "
+                                                                       Assert.Equal({"Plaka Boş Bırakamazsınız"}, Replies(f.Button2, "OK"))
+                                                                       f.txt_sPlakaNo.Text = "34PLK55"
+                                                                       Dim recorded = Replies(f.Button2, "Yes", "OK")(1)
+                                                                       Assert.Equal(3, Text.RegularExpressions.Regex.Matches(recorded, "bildirimin yeni künye numarası : 20260002\d\d").Count)
+                                                                       Assert.Equal(0.0, CDbl(f.GridView1.GetDataRow(0)("KalanMiktar")))
+                                                                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheRegistryRefusesAnEntryOverTheRemainingQuantity()
+        Using main = Owner()
+            Use(Of BildirimSorguPresenter)(main.btnBildirimSorgula, Sub(f)
+                                                                       Query(f, 2026000203)
+                                                                       Replies(f.Button1, "Yes", "OK")
+                                                                       ' 20 + 30 + 20 of the 60 left: the third entry finds 10.
+                                                                       Edit(f.GridControl1, "202", "30")
+                                                                       Dim lines = Replies(f.Button2, "Yes", "OK")(1).Split({vbNewLine}, StringSplitOptions.RemoveEmptyEntries)
+                                                                       Assert.Equal(3, lines.Length)
+                                                                       Assert.Contains("yeni künye numarası", lines(1))
+                                                                       Assert.EndsWith("hata Kodu : 5, Hata Mesajı : Referans künyenin kalan miktarı yetersiz. Kalan : 10", lines(2))
+                                                                       Assert.Equal(10.0, CDbl(f.GridView1.GetDataRow(0)("KalanMiktar")))
+                                                                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NihaiTuketimTakesCodesAndPricesFromTheDatabase()
+        Using main = SignedIn()
+            Use(Of BildirimSorguPresenter)(main.btnBildirimSorgula, Sub(f)
+                                                                       f.cmbKunyeTuru.SelectedIndex = 1
+                                                                       Query(f, 2026000101)
+                                                                       Assert.Equal("DOM001", f.GridView1.GetDataRow(0)("MalinKodu"))
+                                                                       Assert.Equal(24.9D, CDec(f.GridView1.GetDataRow(0)("MalinSatisFiyati")))
+                                                                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EditingACodeSavesTheMappingAndShowsThatCodesPrice()
+        Using main = SignedIn()
+            Use(Of BildirimSorguPresenter)(main.btnBildirimSorgula, Sub(f)
+                                                                       f.cmbKunyeTuru.SelectedIndex = 1
+                                                                       Query(f, 2026000102)
+                                                                       Edit(f.GridControl1, "MalinKodu", "BIB001")
+                                                                       Assert.Equal(39.75D, CDec(f.GridView1.GetDataRow(0)("MalinSatisFiyati")))
+                                                                       Edit(f.GridControl1, "MalinKodu", "ELM001")
+                                                                       Assert.Equal(18D, CDec(f.GridView1.GetDataRow(0)("MalinSatisFiyati")))
+                                                                       Assert.Equal("ELM001", KeyCode.sorgula_String("Select sModel from tbEFaturaKodlama Where sVergiNo = '11111111111' and sKodu = 'BIBER|SIVRI'"))
+                                                                       Assert.Equal(1L, KeyCode.sorgula_nStokID("Select COUNT(*) from tbEFaturaKodlama Where sKodu = 'BIBER|SIVRI'"))
+                                                                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EtiketPreviewsALabelOfTheSelectedRowWithItsProducer()
+        Dim report = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "Formlar", "Etiket", "JALTAZO_Etiket.frx"))
+        Dim labels As DataTable = Nothing
+        Using main = SignedIn()
+            Use(Of BildirimSorguPresenter)(main.btnBildirimSorgula, Sub(f)
+                                                                       f.cmbKunyeTuru.SelectedIndex = 1
+                                                                       Query(f, 2026000101)
+                                                                       WhenShown("Rapor Seç...", Sub(dialog)
+                                                                                                      WhenShown("ReportPreview", Sub(preview)
+                                                                                                                                     labels = CType(preview.Controls.OfType(Of DataGridView).First.DataSource, DataTable).Copy
+                                                                                                                                     preview.Close()
+                                                                                                                                 End Sub)
+                                                                                                      Dim all = Descendants(dialog)
+                                                                                                      all.OfType(Of ComboBox).First(Function(c) c.Text.EndsWith("JALTAZO_Etiket.frx")).Text = report
+                                                                                                      all.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                                                                                                  End Sub)
+                                                                       f.Button3.PerformClick()
+                                                                   End Sub)
+        End Using
+        Dim label = labels.Rows.Cast(Of DataRow).Single
+        Assert.Equal({"2026000101", "DOMATES", "SALKIM", "ALI CIFTCI", "ANTALYA / KUMLUCA", "DOM001"}, {"MalinKunyeNo", "MalinAdi", "MalinCinsAdi", "UreticisininAdUnvani", "UretimYeri", "MalinKodu"}.Select(Function(c) label(c).ToString))
+    End Sub
+
+    Private Function Descendants(control As Control) As IEnumerable(Of Control)
+        Return control.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
+End Class
