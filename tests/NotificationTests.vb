@@ -13,12 +13,17 @@ Public Class NotificationTests
         f.btnSorgula.PerformClick()
     End Sub
 
-    ''' <summary>Types a value into a grid cell as a user does.</summary>
+    ''' <summary>Types a value into a grid cell as a user does; what the edit threw fails the test.</summary>
     Private Sub Edit(grid As DataGridView, column As String, text As String)
+        Dim failure As Exception = Nothing
+        Dim onError As DataGridViewDataErrorEventHandler = Sub(sender, e) failure = e.Exception
+        AddHandler grid.DataError, onError
         grid.CurrentCell = grid.Rows(0).Cells(column)
         grid.BeginEdit(True)
         grid.EditingControl.Text = text
         grid.EndEdit()
+        RemoveHandler grid.DataError, onError
+        Assert.Null(failure)
     End Sub
 
     <Fact>
@@ -56,6 +61,7 @@ Public Class NotificationTests
         Using main = Owner()
             Use(Of BildirimSorguPresenter)(main.btnBildirimSorgula, Sub(f)
                                                                        Query(f, 2026000203)
+                                                                       f.txt_sPlakaNo.Text = "34PLK55"
                                                                        Replies(f.Button1, "Yes", "OK")
                                                                        ' 20 + 30 + 20 of the 60 left: the third entry finds 10.
                                                                        Edit(f.GridControl1, "202", "30")
