@@ -22,11 +22,10 @@ Namespace FastReport
 
         Public Property ScriptLanguage As Language
         Public ReadOnly Property PrintSettings As New PrintSettings
-        ''' <summary>The text of the loaded report file.</summary>
-        Public Property ReportText As String
 
+        ''' <summary>Reads the report file, so a missing one fails as it does with the renderer.</summary>
         Public Sub Load(fileName As String)
-            ReportText = IO.File.ReadAllText(fileName)
+            IO.File.ReadAllText(fileName)
             m_FileName = fileName
         End Sub
 

@@ -3,9 +3,8 @@ Public Class DatabaseTests
     <Fact>
     Public Sub BaglanEnablesTheScreensWhenTheServerAnswers()
         Using main = MainWindow()
-            main.txt_sqlServer.Text = "(LOCAL)"
             main.textBoxPassword.Text = "Sifre1"
-            main.Button16.PerformClick()
+            Baglan(main)
             Assert.True(main.GroupControl1.Enabled)
             Assert.Equal("(LOCAL)", Settings("CONNECT").GetValue("SERVER"))
             Assert.Equal("Sifre1", Settings("HAL").GetValue("Password"))
@@ -13,26 +12,24 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub BaglanShowsBaglantiHatasiWhenNothingAnswers()
+    Public Sub BaglanShowsBaglantiHatasiWhenTheServerRefusesTheLogin()
         Using main = MainWindow()
-            main.txt_sqlServer.Text = "127.0.0.1,1"
             Dim shown As String = Nothing
             WhenShown("MessageBoxForm", Sub(box)
                                      shown = MessageText(box)
                                      box.Close()
                                  End Sub)
-            main.Button16.PerformClick()
+            Baglan(main, "yanlis")
             Assert.Equal("Bağlantı Hatası", shown)
             Assert.False(main.GroupControl1.Enabled)
-            Assert.Equal("127.0.0.1,1", Settings("CONNECT").GetValue("SERVER"))
+            Assert.Equal("yanlis", Settings("CONNECT").GetValue("PASSWORD"))
         End Using
     End Sub
 
     <Fact>
     Public Sub QueryHelpersReadTheShopDatabase()
         Using main = MainWindow()
-            main.txt_sqlServer.Text = "(LOCAL)"
-            main.Button16.PerformClick()
+            Baglan(main)
         End Using
         Assert.Equal("1", KeyCode.sorgula_String("SET TRANSACTION ISOLATION LEVEL READ UNCOMMITTED Select nStokID from tbStok Where sKodu = 'DOM001'"))
         Assert.Null(KeyCode.sorgula_String("Select sKodu from tbStok Where sKodu = 'YOK'"))

@@ -104,10 +104,18 @@ Module Ui
         Settings("HAL").SetValue("Password", password)
         Settings("HAL").SetValue("ServicePassword", servicePassword)
         Dim main = MainWindow()
-        main.txt_sqlServer.Text = "(LOCAL)"
-        main.Button16.PerformClick()
+        Baglan(main)
         Return main
     End Function
+
+    ''' <summary>Presses Bağlan with the login and database the SQL Server stand-in serves, and the given password.</summary>
+    Public Sub Baglan(main As WSBildirim, Optional sqlPassword As String = "")
+        main.txt_sqlServer.Text = "(LOCAL)"
+        main.txt_sqlDatabase.Text = "BUSINESS"
+        main.txt_sqlLoginName.Text = "SA"
+        main.txt_sqlPassword.Text = sqlPassword
+        main.Button16.PerformClick()
+    End Sub
 
     Public Function Settings(name As String) As RegistryKey
         Return Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey(name)

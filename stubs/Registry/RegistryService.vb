@@ -99,17 +99,15 @@ Public Class RegistryService
     End Function
 
     Public Function GenelServisHalIciIsyeri(request As G.BaseRequestMessageOf_HalIciIsyeriIstek) As G.BaseResponseMessageOf_HalIciIsyeriCevap Implements G.IGenelService.GenelServisHalIciIsyeri
-        Return Answer(Of G.BaseResponseMessageOf_HalIciIsyeriCevap)(request, Function() New G.HalIciIsyeriCevap With {.Isyerleri = data.<Isyeri>.Select(Function(x) New G.HalIciIsyeriDTO With {.Id = x.@Id, .IsyeriAdi = x.@Ad, .HalId = x.@HalId, .HalAdi = x.@HalAdi, .TcKimlikVergiNo = x.@TcKimlikVergiNo}).ToList})
+        Throw New NotSupportedException()
     End Function
 
     Public Function GenelServisIsletmeTurleri(request As G.BaseRequestMessageOf_IsletmeTurleriIstek) As G.BaseResponseMessageOf_IsletmeTurleriCevap Implements G.IGenelService.GenelServisIsletmeTurleri
         Return Answer(Of G.BaseResponseMessageOf_IsletmeTurleriCevap)(request, Function() New G.IsletmeTurleriCevap With {.IsletmeTurleri = data.<IsletmeTuru>.Select(Function(x) New G.IsletmeTuruDTO With {.Id = x.@Id, .IsletmeTuruAdi = x.@Ad}).ToList})
     End Function
 
-    ''' <summary>The depots of a TC / tax number, the caller's own when none is given.</summary>
     Public Function GenelServisDepolar(request As G.BaseRequestMessageOf_DepolarIstek) As G.BaseResponseMessageOf_DepolarCevap Implements G.IGenelService.GenelServisDepolar
-        Dim tc = If(Blank(request.Istek?.TcKimlikVergiNo), request.UserName, request.Istek.TcKimlikVergiNo)
-        Return Answer(Of G.BaseResponseMessageOf_DepolarCevap)(request, Function() New G.DepolarCevap With {.Depolar = data.<Depo>.Where(Function(x) x.@TcKimlikVergiNo = tc).Select(Function(x) New G.DepoDTO With {.Id = x.@Id, .DepoAdi = x.@Ad, .Adres = x.@Adres, .IlId = x.@IlId, .IlceId = x.@IlceId, .BeldeId = x.@BeldeId}).ToList})
+        Throw New NotSupportedException()
     End Function
 
     ''' <summary>The branches of a TC / tax number, the caller's own when none is given.</summary>
@@ -123,7 +121,7 @@ Public Class RegistryService
 #Region "UrunService"
 
     Public Function UrunServiceMalinNiteligi(request As U.BaseRequestMessageOf_MalinNiteligiIstek) As U.BaseResponseMessageOf_MalinNiteligiCevap Implements U.IUrunService.UrunServiceMalinNiteligi
-        Return Answer(Of U.BaseResponseMessageOf_MalinNiteligiCevap)(request, Function() New U.MalinNiteligiCevap With {.MalinNitelikleri = data.<Nitelik>.Select(Function(x) New U.MalinNiteligiDTO With {.Id = x.@Id, .MalinNiteligiAdi = x.@Ad}).ToList})
+        Throw New NotSupportedException()
     End Function
 
     Public Function UrunServiceUrunler(request As U.BaseRequestMessageOf_UrunlerIstek) As U.BaseResponseMessageOf_UrunlerCevap Implements U.IUrunService.UrunServiceUrunler
@@ -139,7 +137,7 @@ Public Class RegistryService
     End Function
 
     Public Function UrunServiceUrunCinsleri(request As U.BaseRequestMessageOf_UrunCinsleriIstek) As U.BaseResponseMessageOf_UrunCinsleriCevap Implements U.IUrunService.UrunServiceUrunCinsleri
-        Return Answer(Of U.BaseResponseMessageOf_UrunCinsleriCevap)(request, Function() New U.UrunCinsleriCevap With {.UrunCinsleri = data.<Urun>.Where(Function(x) x.@Id = CStr(request.Istek.UrunId)).<Cins>.Select(Function(x) New U.UrunCinsiDTO With {.Id = x.@Id, .UrunCinsiAdi = x.@Ad, .UrunId = request.Istek.UrunId}).ToList})
+        Throw New NotSupportedException()
     End Function
 
 #End Region
@@ -187,7 +185,7 @@ Public Class RegistryService
     End Function
 
     Public Function BildirimServisReferansKunyeler(request As B.BaseRequestMessageOf_ReferansKunyeIstek) As B.BaseResponseMessageOf_ReferansKunyeCevap Implements B.IBildirimService.BildirimServisReferansKunyeler
-        Return Answer(Of B.BaseResponseMessageOf_ReferansKunyeCevap)(request, Function() New B.ReferansKunyeCevap With {.ReferansKunyeler = Kunyeler(request.UserName).Where(Function(k) k.@KunyeTuru = "1" AndAlso (request.Istek.KunyeNo = 0 OrElse k.@KunyeNo = CStr(request.Istek.KunyeNo)) AndAlso (Not request.Istek.KalanMiktariSifirdanBuyukOlanlar OrElse Val(k.@KalanMiktar) > 0)).Select(Function(k) New B.ReferansKunyeDTO With {.KunyeNo = k.@KunyeNo, .KalanMiktar = Val(k.@KalanMiktar), .MalinMiktari = Val(k.@Miktar), .MalinKodNo = k.@UrunId, .MalinAdi = Ad(data.<Urun>, k.@UrunId), .BildirimTarihi = Gun(k, "Gun")}).ToList})
+        Throw New NotSupportedException()
     End Function
 
     ''' <summary>Whether each number is a registered person, and its sıfat ids.</summary>

@@ -1,5 +1,5 @@
 ' SQL Server stand-in: a small TDS server on 127.0.0.1 that answers SqlClient's PRELOGIN (without
-' encryption) and LOGIN7, and runs each SQL batch's statements in SQLite (Mono.Data.Sqlite). Results
+' encryption) and LOGIN7 (checking the login, password and database against its settings), and runs each SQL batch's statements in SQLite (Mono.Data.Sqlite). Results
 ' come back as text, integer, float or decimal columns with row counts; SQL errors as TDS errors.
 Imports System.Configuration
 Imports System.Net
@@ -42,7 +42,10 @@ Module TdsServer
                     If message Is Nothing Then Return
                     Select Case type
                         Case &H12 : Send(stream, &H4, PreloginReply())
-                        Case &H10 : Send(stream, &H4, LoginReply())
+                        Case &H10
+                            Dim refusal = LoginRefusal(message)
+                            If refusal IsNot Nothing Then Send(stream, &H4, refusal) : Return
+                            Send(stream, &H4, LoginReply())
                         Case &H1
                             Dim headers = BitConverter.ToInt32(message, 0)
                             Send(stream, &H4, RunBatch(Encoding.Unicode.GetString(message, headers, message.Length - headers)))
@@ -101,9 +104,29 @@ Module TdsServer
         Return New Byte() {0, 0, 11, 0, 6, 1, 0, 17, 0, 1, &HFF, 16, 0, 0, 0, 0, 0, 2}
     End Function
 
+    ''' <summary>
+    ''' The error a real server gives when LOGIN7's user name or password (compared with the
+    ''' settings Login and Password) or its database (Database; none asked for means that one) is
+    ''' not accepted; Nothing when the login is accepted.
+    ''' </summary>
+    Private Function LoginRefusal(login As Byte()) As Byte()
+        Dim field = Function(at As Integer) login.Skip(BitConverter.ToUInt16(login, at)).Take(2 * BitConverter.ToUInt16(login, at + 2)).ToArray()
+        Dim userName = Encoding.Unicode.GetString(field(40))
+        ' The protocol scrambles each byte of the password: its nibbles swapped, then XOR 0xA5.
+        Dim password = Encoding.Unicode.GetString(field(44).Select(Function(b) CByte(((b Xor &HA5) << 4 And &HF0) Or (b Xor &HA5) >> 4)).ToArray())
+        Dim databaseName = Encoding.Unicode.GetString(field(68))
+        If Not String.Equals(userName, ConfigurationManager.AppSettings("Login"), StringComparison.OrdinalIgnoreCase) OrElse password <> ConfigurationManager.AppSettings("Password") Then
+            Return ErrorReply("Login failed for user '" & userName & "'.", 18456, 14)
+        End If
+        If databaseName <> "" AndAlso Not String.Equals(databaseName, ConfigurationManager.AppSettings("Database"), StringComparison.OrdinalIgnoreCase) Then
+            Return ErrorReply("Cannot open database """ & databaseName & """ requested by the login. The login failed.", 4060, 11)
+        End If
+        Return Nothing
+    End Function
+
     Private Function LoginReply() As Byte()
         Dim reply As New Tokens
-        reply.EnvChange(1, BVarChar("master"), BVarChar("master"))
+        reply.EnvChange(1, BVarChar(ConfigurationManager.AppSettings("Database")), BVarChar("master"))
         reply.EnvChange(7, New Byte() {5, 9, 4, &HD0, 0, 52}, New Byte() {0})
         reply.EnvChange(4, BVarChar("4096"), BVarChar("4096"))
         Dim ack As New MemoryStream
@@ -116,13 +139,13 @@ Module TdsServer
         Return reply.ToArray()
     End Function
 
-    Private Function ErrorReply(text As String) As Byte()
+    Private Function ErrorReply(text As String, Optional number As Integer = 50000, Optional severity As Byte = 16) As Byte()
         Dim reply As New Tokens
         Dim info As New MemoryStream
         Dim w As New BinaryWriter(info)
-        w.Write(50000)
+        w.Write(number)
         w.Write(CByte(1))
-        w.Write(CByte(16))
+        w.Write(severity)
         w.Write(CShort(text.Length))
         w.Write(Encoding.Unicode.GetBytes(text))
         w.Write(BVarChar("SQL Server stand-in"))
