@@ -51,9 +51,9 @@ Module KeyCode
     End Function
     Function sorgu_query(ByVal query As String) As String
         ' With nFirmaNo 100 and nDonemNo 1, "*!F" becomes "F0100" and "!D" becomes "D0001". The
-        ' zero prefixes are fixed, so period 12 gives "D00012".
+        ' period takes four digits, so period 12 gives "D0012".
         query = Replace(query, "*!F", "F0" & nFirmaNo.ToString)
-        query = Replace(query, "!D", "D000" & nDonemNo.ToString)
+        query = Replace(query, "!D", "D" & nDonemNo.ToString("0000"))
         Return query
     End Function
     Function sorgula_nSayi(ByVal query As String) As Int64
@@ -72,6 +72,8 @@ Module KeyCode
         Try
             mysayi = myCommand.ExecuteScalar
         Catch ex As Exception
+        Finally
+            myConnection.Close()
         End Try
         Return mysayi
     End Function
@@ -85,8 +87,12 @@ Module KeyCode
         myCommand.Connection = myConnection
         myConnection.Open()
         ' No rows converts to 0, but a NULL result throws here.
-        Dim dSayi As Decimal = myCommand.ExecuteScalar
-        Return dSayi
+        Try
+            Dim dSayi As Decimal = myCommand.ExecuteScalar
+            Return dSayi
+        Finally
+            myConnection.Close()
+        End Try
     End Function
     Function sorgula_String(ByVal query As String) As String
         Dim myCommand As New SqlClient.SqlCommand
@@ -98,8 +104,12 @@ Module KeyCode
         myCommand.Connection = myConnection
         myConnection.Open()
         ' No rows returns Nothing, and a numeric result comes back as its text.
-        Dim sData As String = myCommand.ExecuteScalar
-        Return sData
+        Try
+            Dim sData As String = myCommand.ExecuteScalar
+            Return sData
+        Finally
+            myConnection.Close()
+        End Try
     End Function
 #Region "Grid Ozellik Degistirmek Icin...."
     ''' <summary>
@@ -172,15 +182,18 @@ Module KeyCode
         myCommand.Connection = myConnection
         myConnection.Open()
         Dim myData As New DataSet
-        Dim iReturnValue As Int32 = myAdapter.Fill(myData, sTable)
-        myConnection.Close()
+        Try
+            Dim iReturnValue As Int32 = myAdapter.Fill(myData, sTable)
+        Finally
+            myConnection.Close()
+        End Try
         myConnection = Nothing
         myCommand = Nothing
         Return myData
     End Function
     Function sorgu_sayi(ByVal deger As Object, ByVal sonuc As Int64) As Decimal
-        ' DBNull and an empty string both print as "", so either one is replaced by sonuc.
-        If deger.ToString = "" Then
+        ' Nothing (no rows), DBNull and an empty string all give "", so each is replaced by sonuc.
+        If Convert.ToString(deger) = "" Then
             deger = sonuc
         End If
         Return deger
@@ -203,10 +216,13 @@ Module KeyCode
         ' A parameter whose value is Nothing is not sent to the server, so Nothing is passed as an
         ' empty string.
         myCommand.Parameters.AddWithValue("@sDovizCinsi", If(sDovizCinsi, ""))
-        ' A NULL rate falls back to 1.
-        Dim dKur As Decimal = sorgu_sayi(myCommand.ExecuteScalar, 1)
-        myConnection.Close()
-        Return dKur
+        ' No rate, or a NULL rate, falls back to 1.
+        Try
+            Dim dKur As Decimal = sorgu_sayi(myCommand.ExecuteScalar, 1)
+            Return dKur
+        Finally
+            myConnection.Close()
+        End Try
     End Function
     Function sorgula_nStokID(ByVal query As String) As Int64
         Dim myCommand As New SqlClient.SqlCommand
@@ -223,6 +239,8 @@ Module KeyCode
             nStokID = sorgu_sayi(myCommand.ExecuteScalar, 0)
         Catch ex As Exception
             nStokID = 0
+        Finally
+            myConnection.Close()
         End Try
         Return nStokID
     End Function

@@ -38,5 +38,33 @@ Public Class DatabaseTests
         Assert.Equal(3L, KeyCode.sorgula_nStokID("Select COUNT(*) from tbStok"))
         ' A query the server refuses gives 0.
         Assert.Equal(0L, KeyCode.sorgula_nStokID("Select COUNT(*) from tbYok"))
+        ' No rows (Nothing) takes the fallback, as a NULL does.
+        Assert.Equal(1D, KeyCode.sorgu_sayi(Nothing, 1))
+        KeyCode.nDonemNo = 12
+        Try
+            Assert.Equal("Select * from F0100D0012_tbFis", KeyCode.sorgu_query("Select * from *!F!D_tbFis"))
+        Finally
+            KeyCode.nDonemNo = 1
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub QueryHelpersGiveTheirConnectionBack()
+        Using main = MainWindow()
+            Baglan(main)
+        End Using
+        Dim connection = KeyCode.sConnection
+        ' With a single pooled connection, a helper that keeps its connection makes the next one wait and time out.
+        KeyCode.sConnection = connection & ";Max Pool Size=1;Connect Timeout=3"
+        Try
+            For i = 1 To 2
+                Assert.Equal(3L, KeyCode.sorgula_nSayi("Select COUNT(*) from tbStok"))
+                Assert.Equal(24.9D, KeyCode.sorgula_decimal("Select lFiyat from tbStokFiyati Where nStokID = 1 and sFiyatTipi = '1'"))
+                Assert.Equal("DOM001", KeyCode.sorgula_String("Select sKodu from tbStok Where nStokID = 1"))
+                Assert.Equal(3L, KeyCode.sorgula_nStokID("Select COUNT(*) from tbStok"))
+            Next
+        Finally
+            KeyCode.sConnection = connection
+        End Try
     End Sub
 End Class
