@@ -54,30 +54,40 @@ Public Class WSBildirim
             textboxUserName.Text = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("HAL").GetValue("UserName")
         Catch ex As Exception
             textboxUserName.Text = "0000000000"
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("UserName", textboxUserName.Text)
+            ' Without write access to the machine hive the default is only shown, not stored.
+            Try
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("UserName", textboxUserName.Text)
+            Catch exYaz As Exception
+            End Try
         End Try
         Try
-            textBoxPassword.Text = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("HAL").GetValue("Password")
+            textBoxPassword.Text = sifre_coz(Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("HAL").GetValue("Password"))
         Catch ex As Exception
             textBoxPassword.Text = "PASSWORD_PLACEHOLDER"
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("Password", textBoxPassword.Text)
+            Try
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("Password", sifrele(textBoxPassword.Text))
+            Catch exYaz As Exception
+            End Try
         End Try
 
         Try
-            textBoxCode.Text = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("HAL").GetValue("ServicePassword")
+            textBoxCode.Text = sifre_coz(Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("HAL").GetValue("ServicePassword"))
         Catch ex As Exception
             textBoxCode.Text = "SERVICE_CODE_PLACEHOLDER"
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("ServicePassword", textBoxCode.Text)
+            Try
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("ServicePassword", sifrele(textBoxCode.Text))
+            Catch exYaz As Exception
+            End Try
         End Try
 
         Try
-            ' All settings below share one Try, so a single missing CONNECT or FATURA key sends
-            ' every value to the defaults in the Catch, even values already read. The Catch then
-            ' overwrites the stored CONNECT and FATURA values with those defaults.
+            ' The CONNECT settings and the FATURA settings below each have their own Try. A missing
+            ' key sends only the values of that key to the defaults in its Catch, which then stores
+            ' those defaults under that key.
             sqlServer = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("CONNECT").GetValue("SERVER")
             sqlDatabase = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("CONNECT").GetValue("DATABASE")
             sqlLoginName = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("CONNECT").GetValue("USER")
-            sqlPassword = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("CONNECT").GetValue("PASSWORD")
+            sqlPassword = sifre_coz(Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("CONNECT").GetValue("PASSWORD"))
 
             KeyCode.sFiyat1 = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("CONNECT").GetValue("sFiyat1")
             KeyCode.sFiyat2 = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("CONNECT").GetValue("sFiyat2")
@@ -93,11 +103,6 @@ Public Class WSBildirim
             ' runs earlier, the box keeps its designer text. The Catch neither defaults nor writes
             ' sDateFormat; only Button16 stores it.
             txt_dateformat.Text = KeyCode.sDateFormat
-
-            sBarcodeStd = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("FATURA").GetValue("BARCODESTD")
-            KeyCode.sBarcodeStd_Kg = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("FATURA").GetValue("BARCODESTD_KG")
-            KeyCode.sBarcodeStd_Gr = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("FATURA").GetValue("BARCODESTD_GR")
-
         Catch ex As Exception
             sqlServer = "(LOCAL)"
             sqlDatabase = "BUSINESS"
@@ -111,29 +116,41 @@ Public Class WSBildirim
             KeyCode.sFiyatM = "M"
 
             KeyCode.sAktifFiyatTipi = "1"
+            KeyCode.sDepo = "D001"
+            ' Writing under LocalMachine needs write access to that hive; without it the defaults
+            ' are only used, not stored.
+            Try
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("SERVER", sqlServer)
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("DATABASE", sqlDatabase)
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("USER", sqlLoginName)
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("PASSWORD", sifrele(sqlPassword))
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sDepo", KeyCode.sDepo)
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyat1", KeyCode.sFiyat1)
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyat2", KeyCode.sFiyat2)
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyat3", KeyCode.sFiyat3)
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyatA", KeyCode.sFiyatA)
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyatM", KeyCode.sFiyatM)
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sAktifFiyatTipi", KeyCode.sAktifFiyatTipi)
+            Catch exYaz As Exception
+            End Try
+        End Try
+        Try
+            sBarcodeStd = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("FATURA").GetValue("BARCODESTD")
+            KeyCode.sBarcodeStd_Kg = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("FATURA").GetValue("BARCODESTD_KG")
+            KeyCode.sBarcodeStd_Gr = Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("FATURA").GetValue("BARCODESTD_GR")
+
+        Catch ex As Exception
             sBarcodeStd = "27"
             ' These are integers, so SetValue stores them as DWORD values, unlike the string
             ' settings.
             KeyCode.sBarcodeStd_Kg = 2
             KeyCode.sBarcodeStd_Gr = 3
-            KeyCode.sDepo = "D001"
-            ' Writing under LocalMachine needs write access to that hive, and an exception here is
-            ' not caught in this method.
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("SERVER", sqlServer)
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("DATABASE", sqlDatabase)
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("USER", sqlLoginName)
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("PASSWORD", sqlPassword)
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sDepo", KeyCode.sDepo)
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyat1", KeyCode.sFiyat1)
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyat2", KeyCode.sFiyat2)
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyat3", KeyCode.sFiyat3)
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyatA", KeyCode.sFiyatA)
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyatM", KeyCode.sFiyatM)
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sAktifFiyatTipi", KeyCode.sAktifFiyatTipi)
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("FATURA").SetValue("BARCODESTD", sBarcodeStd)
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("FATURA").SetValue("BARCODESTD_KG", KeyCode.sBarcodeStd_Kg)
-            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("FATURA").SetValue("BARCODESTD_GR", KeyCode.sBarcodeStd_Gr)
-
+            Try
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("FATURA").SetValue("BARCODESTD", sBarcodeStd)
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("FATURA").SetValue("BARCODESTD_KG", KeyCode.sBarcodeStd_Kg)
+                Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("FATURA").SetValue("BARCODESTD_GR", KeyCode.sBarcodeStd_Gr)
+            Catch exYaz As Exception
+            End Try
         End Try
         txt_sqlServer.Text = sqlServer
         txt_sqlDatabase.Text = sqlDatabase
@@ -174,41 +191,71 @@ Public Class WSBildirim
         KeyCode.sAktifFiyatTipi = txt_sAktifFiyatTipi.Text
         sBarcodeStd = txt_sBarcodestd.Text
         ' CInt throws on text that is not a number before any registry write, so a bad gramaj
-        ' value saves nothing. CInt rounds halves to even, so "2.5" gives 2.
-        KeyCode.sBarcodeStd_Kg = CInt(txt_sGramajKg.Text)
-        KeyCode.sBarcodeStd_Gr = CInt(txt_sGramajGr.Text)
+        ' value saves nothing and is reported. CInt rounds halves to even, so "2.5" gives 2.
+        Try
+            KeyCode.sBarcodeStd_Kg = CInt(txt_sGramajKg.Text)
+            KeyCode.sBarcodeStd_Gr = CInt(txt_sGramajGr.Text)
+        Catch ex As Exception
+            MsgBox("Kg ve Gr Sayı Olmalıdır", MsgBoxStyle.Critical, "Dikkat")
+            Exit Sub
+        End Try
         KeyCode.sDateFormat = txt_dateformat.Text
         KeyCode.sDepo = txt_sDepo.Text
         KeyCode.sMagaza = KeyCode.sDepo
 
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("SERVER", sqlServer)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("DATABASE", sqlDatabase)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("USER", sqlLoginName)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("PASSWORD", sqlPassword)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sDepo", KeyCode.sDepo)
+        ' Without write access to the machine hive nothing is stored, and the connection is still
+        ' tested with the values in the boxes.
+        Try
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("SERVER", sqlServer)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("DATABASE", sqlDatabase)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("USER", sqlLoginName)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("PASSWORD", sifrele(sqlPassword))
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sDepo", KeyCode.sDepo)
 
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyat1", KeyCode.sFiyat1)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyat2", KeyCode.sFiyat2)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyat3", KeyCode.sFiyat3)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyatA", KeyCode.sFiyatA)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyatM", KeyCode.sFiyatM)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sAktifFiyatTipi", KeyCode.sAktifFiyatTipi)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sDateFormat", KeyCode.sDateFormat)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyat1", KeyCode.sFiyat1)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyat2", KeyCode.sFiyat2)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyat3", KeyCode.sFiyat3)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyatA", KeyCode.sFiyatA)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sFiyatM", KeyCode.sFiyatM)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sAktifFiyatTipi", KeyCode.sAktifFiyatTipi)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("CONNECT").SetValue("sDateFormat", KeyCode.sDateFormat)
 
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("FATURA").SetValue("BARCODESTD", sBarcodeStd)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("FATURA").SetValue("BARCODESTD_KG", KeyCode.sBarcodeStd_Kg)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("FATURA").SetValue("BARCODESTD_GR", KeyCode.sBarcodeStd_Gr)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("FATURA").SetValue("BARCODESTD", sBarcodeStd)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("FATURA").SetValue("BARCODESTD_KG", KeyCode.sBarcodeStd_Kg)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("FATURA").SetValue("BARCODESTD_GR", KeyCode.sBarcodeStd_Gr)
 
-        ' The credentials are stored before the connection test, so they are kept even when the
-        ' test fails.
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("UserName", textboxUserName.Text)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("Password", textBoxPassword.Text)
-        Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("ServicePassword", textBoxCode.Text)
+            ' The credentials are stored before the connection test, so they are kept even when the
+            ' test fails.
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("UserName", textboxUserName.Text)
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("Password", sifrele(textBoxPassword.Text))
+            Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("ServicePassword", sifrele(textBoxCode.Text))
+        Catch ex As Exception
+        End Try
         ' Only a successful test enables GroupControl1, which starts disabled. A later failed test
         ' leaves it enabled.
         login()
     End Sub
 
+
+    ''' <summary>
+    ''' Passwords are stored encrypted for the Windows user (DPAPI), so other users of the machine
+    ''' cannot read them from the hive.
+    ''' </summary>
+    Private Function sifrele(ByVal sSifre As String) As String
+        Return Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(sSifre), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+    End Function
+
+    ''' <summary>
+    ''' A value that does not decrypt, such as one stored in plain text before or a missing one, is
+    ''' returned as it is.
+    ''' </summary>
+    Private Function sifre_coz(ByVal deger As Object) As String
+        Try
+            Return System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(deger), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+        Catch ex As Exception
+            Return deger
+        End Try
+    End Function
 
     ''' <summary>
     ''' Shows an error box when the test fails.

@@ -7,7 +7,11 @@ Public Class DatabaseTests
             Baglan(main)
             Assert.True(main.GroupControl1.Enabled)
             Assert.Equal("(LOCAL)", Settings("CONNECT").GetValue("SERVER"))
-            Assert.Equal("Sifre1", Settings("HAL").GetValue("Password"))
+            ' Passwords are stored encrypted, and shown again at the next start.
+            Assert.NotEqual("Sifre1", Settings("HAL").GetValue("Password"))
+        End Using
+        Using main = MainWindow()
+            Assert.Equal("Sifre1", main.textBoxPassword.Text)
         End Using
     End Sub
 
@@ -22,8 +26,23 @@ Public Class DatabaseTests
             Baglan(main, "yanlis")
             Assert.Equal("Bağlantı Hatası", shown)
             Assert.False(main.GroupControl1.Enabled)
-            Assert.Equal("yanlis", Settings("CONNECT").GetValue("PASSWORD"))
+            Assert.NotEqual("yanlis", Settings("CONNECT").GetValue("PASSWORD"))
         End Using
+        Using main = MainWindow()
+            Assert.Equal("yanlis", main.txt_sqlPassword.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BaglanStopsAtAGramajThatIsNotANumber()
+        Settings("CONNECT").SetValue("SERVER", "(LOCAL)")
+        Using main = MainWindow()
+            main.txt_sqlServer.Text = "BASKA"
+            main.txt_sGramajKg.Text = ""
+            Assert.Equal({"Kg ve Gr Sayı Olmalıdır"}, Replies(main.Button16, "OK"))
+            Assert.False(main.GroupControl1.Enabled)
+        End Using
+        Assert.Equal("(LOCAL)", Settings("CONNECT").GetValue("SERVER"))
     End Sub
 
     <Fact>
