@@ -99,7 +99,11 @@ Public Class BildirimSorguPresenter
             txt_sPlakaNo.Text = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software").OpenSubKey("FENNOVEL").OpenSubKey("HAL").GetValue("sPlakaNo")
         Catch ex As Exception
             txt_sPlakaNo.Text = "06ABC123"
-            Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("sPlakaNo", txt_sPlakaNo.Text)
+            ' Without write access to the machine hive the default is only shown, not stored.
+            Try
+                Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("sPlakaNo", txt_sPlakaNo.Text)
+            Catch exYaz As Exception
+            End Try
         End Try
 
         btnSorgula.Focus()
@@ -320,7 +324,7 @@ Public Class BildirimSorguPresenter
             Else
                 MessageBox.Show(String.Format("Hata Kodu : {0}, Hata Mesajı : {1}", response.Sonuc.HataKodu, response.Sonuc.Mesaj))
             End If
-        ElseIf Not response.HataKodlari Is Nothing Then
+        ElseIf Not response.HataKodlari Is Nothing AndAlso response.HataKodlari.Count > 0 Then
             MessageBox.Show(String.Format("Hata Kodu : {0}, Hata Mesajı : {1}", response.HataKodlari(0).HataKodu, response.HataKodlari(0).Mesaj))
         Else
             MessageBox.Show(response.IslemKodu)
@@ -372,9 +376,8 @@ Public Class BildirimSorguPresenter
 #End Region
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        ' ds gets its first table only from a successful sorgula, so a query must have run before
-        ' distributing.
-        If ds.Tables(0).Rows.Count > 0 Then
+        ' ds gets its first table only from a successful sorgula; before one, nothing is distributed.
+        If ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
             If MessageBox.Show("Kalan Miktarları Şubelere Dağıtmak İstediğinize Emin misiniz...?", "Dikkat", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                 Dim row As DataRow
                 For Each row In ds.Tables(0).Rows
@@ -419,8 +422,11 @@ Public Class BildirimSorguPresenter
 
         End If
         ' The plate is written to the registry on every click, also when it is empty and when the
-        ' user declines.
-        Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("sPlakaNo", txt_sPlakaNo.Text)
+        ' user declines. Without write access to the machine hive it is not stored.
+        Try
+            Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("sPlakaNo", txt_sPlakaNo.Text)
+        Catch ex As Exception
+        End Try
     End Sub
 
 
@@ -500,7 +506,7 @@ Public Class BildirimSorguPresenter
                         MessageBox.Show(String.Format("Hata Kodu : {0}, Hata Mesajı : {1}" & vbNewLine, response.Sonuc.HataKodu, response.Sonuc.Mesaj))
                     End If
                 Else
-                    MessageBox.Show(String.Format("Islem Kodu : {0}, Hata Kodu : {1}, Hata Mesajı : {2}" & vbNewLine, response.IslemKodu, response.HataKodlari(0).HataKodu, response.HataKodlari(0).Mesaj))
+                    MessageBox.Show(String.Format("Islem Kodu : {0}, Hata Kodu : {1}, Hata Mesajı : {2}" & vbNewLine, response.IslemKodu, response.HataKodlari?.FirstOrDefault()?.HataKodu, response.HataKodlari?.FirstOrDefault()?.Mesaj))
                 End If
             End If
         Finally
@@ -962,9 +968,8 @@ Public Class BildirimSorguPresenter
 
         ' Index 0 is the placeholder with Id 0, which leaves the grid unfiltered.
         If Trim(sec_Sube.SelectedValue) <> 0 Then
-            ' The filter is a prefix match on the text of the Id, so Id 1 also keeps rows for 10,
-            ' 15 or 102.
-            GridView1.Columns("GidecekIsyeriId").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[GidecekIsyeriId] LIKE '" + sec_Sube.SelectedValue.ToString + "%'")
+            ' Only the rows going to exactly this Id are kept.
+            GridView1.Columns("GidecekIsyeriId").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[GidecekIsyeriId] = " + sec_Sube.SelectedValue.ToString)
         End If
     End Sub
 
@@ -1010,14 +1015,16 @@ Public Class BildirimSorguPresenter
                 ds_e.Tables.Add(dt)
 
                 Dim row As DataRow
-                For Each row In ds.Tables(0).Rows
+                If ds.Tables.Count > 0 Then
+                    For Each row In ds.Tables(0).Rows
 
-                Next
+                    Next
+                End If
 
             Else
                 MessageBox.Show(String.Format("Hata Kodu : {0}, Hata Mesajı : {1}", response.Sonuc.HataKodu, response.Sonuc.Mesaj))
             End If
-        ElseIf Not response.HataKodlari Is Nothing Then
+        ElseIf Not response.HataKodlari Is Nothing AndAlso response.HataKodlari.Count > 0 Then
             MessageBox.Show(String.Format("Hata Kodu : {0}, Hata Mesajı : {1}", response.HataKodlari(0).HataKodu, response.HataKodlari(0).Mesaj))
         Else
             MessageBox.Show(response.IslemKodu)
@@ -1063,7 +1070,7 @@ Public Class BildirimSorguPresenter
 
                 ' A zero count takes the insert path and any other count the update path. Either
                 ' way, the price is then read again for the new code.
-                If KeyCode.sorgula_nStokID("SET TRANSACTION ISOLATION LEVEL READ UNCOMMITTED" + "  Select COUNT(*) from tbHalKodlama Where sKodu = '" + SqlMetin(ptr("MalinAdi")) + "|" + SqlMetin(ptr("MalinCinsi")) + "' and sVergiNo = '" + SqlMetin(userName) + "' ") = 0 Then
+                If KeyCode.sorgula_nStokID("SET TRANSACTION ISOLATION LEVEL READ UNCOMMITTED" + "  Select COUNT(*) from tbEFaturaKodlama Where sKodu = '" + SqlMetin(ptr("MalinAdi")) + "|" + SqlMetin(ptr("MalinCinsi")) + "' and sVergiNo = '" + SqlMetin(userName) + "' ") = 0 Then
                     tbEFaturaKodlama_kaydet_yeni(userName, ptr("MalinAdi").ToString + "|" + ptr("MalinCinsi").ToString, ptr("MalinKodu").ToString)
                 Else
                     tbEFaturaKodlama_kaydet_duzelt(userName, ptr("MalinAdi").ToString + "|" + ptr("MalinCinsi").ToString, ptr("MalinKodu").ToString)
@@ -1095,8 +1102,11 @@ Public Class BildirimSorguPresenter
 
         If connect.State = ConnectionState.Closed Then connect.Open()
         command.CommandText = KeyCode.sorgu_query("SET DATEFORMAT DMY SET TRANSACTION ISOLATION LEVEL READ UNCOMMITTED INSERT INTO tbEFaturaKodlama                       (sVergiNo, sKodu, sModel) VALUES     ('" + SqlMetin(sVergiNo) + "', '" + SqlMetin(sKodu) + "', '" + SqlMetin(sModel) + "')")
-        command.ExecuteNonQuery()
-        connect.Close()
+        Try
+            command.ExecuteNonQuery()
+        Finally
+            connect.Close()
+        End Try
     End Sub
 
     Private Sub tbEFaturaKodlama_kaydet_duzelt(ByVal sVergiNo As String, ByVal sKodu As String, ByVal sModel As String)
@@ -1110,8 +1120,11 @@ Public Class BildirimSorguPresenter
 
         If connect.State = ConnectionState.Closed Then connect.Open()
         command.CommandText = KeyCode.sorgu_query("SET DATEFORMAT DMY SET TRANSACTION ISOLATION LEVEL READ UNCOMMITTED UPDATE    tbEFaturaKodlama SET               sModel = '" + SqlMetin(sModel) + "' Where sVergiNo = '" + SqlMetin(sVergiNo) + "' and sKodu = '" + SqlMetin(sKodu) + "'")
-        command.ExecuteNonQuery()
-        connect.Close()
+        Try
+            command.ExecuteNonQuery()
+        Finally
+            connect.Close()
+        End Try
     End Sub
 
     Private Sub tbEFaturaKodlama_kaydet_sil(ByVal sVergiNo As String, ByVal sKodu As String, ByVal sModel As String)
@@ -1125,8 +1138,11 @@ Public Class BildirimSorguPresenter
 
         If connect.State = ConnectionState.Closed Then connect.Open()
         command.CommandText = KeyCode.sorgu_query("SET DATEFORMAT DMY SET TRANSACTION ISOLATION LEVEL READ UNCOMMITTED DELETE FROM tbEFaturaKodlama Where sVergiNo = '" + SqlMetin(sVergiNo) + "' and sKodu = '" + SqlMetin(sKodu) + "'")
-        command.ExecuteNonQuery()
-        connect.Close()
+        Try
+            command.ExecuteNonQuery()
+        Finally
+            connect.Close()
+        End Try
     End Sub
 
 End Class

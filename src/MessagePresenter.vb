@@ -22,12 +22,12 @@ Public Class MessagePresenter
 
     ''' <summary>
     ''' Shows a failed call of any service response: its Sonuc's code and message, else the first
-    ''' of HataKodlari, else IslemKodu alone.
+    ''' of a non-empty HataKodlari, else IslemKodu alone.
     ''' </summary>
     Public Sub ShowErrorResponse(ByVal response As Object)
         If Not response.Sonuc Is Nothing Then
             ShowErrorMessage(String.Format("Hata Kodu : {0}, Hata Mesajı : {1}", response.Sonuc.HataKodu, response.Sonuc.Mesaj))
-        ElseIf Not response.HataKodlari Is Nothing Then
+        ElseIf Not response.HataKodlari Is Nothing AndAlso response.HataKodlari.Count > 0 Then
             ShowErrorMessage(String.Format("Hata Kodu : {0}, Hata Mesajı : {1}", response.HataKodlari(0).HataKodu, response.HataKodlari(0).Mesaj))
         Else
             ShowErrorMessage(response.IslemKodu)

@@ -3,5 +3,3 @@
 CREATE TABLE tbStok (nStokID INT PRIMARY KEY, sKodu NVARCHAR(30) NOT NULL);
 CREATE TABLE tbStokFiyati (nStokID INT NOT NULL, sFiyatTipi NVARCHAR(4) NOT NULL, lFiyat MONEY NOT NULL);
 CREATE TABLE tbEFaturaKodlama (sVergiNo NVARCHAR(20) NOT NULL, sKodu NVARCHAR(200) NOT NULL, sModel NVARCHAR(30));
--- The market's code mappings are those of tbEFaturaKodlama.
-CREATE VIEW tbHalKodlama AS SELECT sVergiNo, sKodu, sModel FROM tbEFaturaKodlama;

@@ -44,9 +44,9 @@ Public Class TopluKunyePresenter
                 MessageBox.Show(String.Format("Hata Kodu : {0}, Hata Mesajı : {1}", response.Sonuc.HataKodu, response.Sonuc.Mesaj))
             End If
         Else
-            ' Without Sonuc, only the first entry of HataKodlari is shown; with neither, IslemKodu
-            ' alone.
-            If Not response.HataKodlari Is Nothing Then
+            ' Without Sonuc, only the first entry of HataKodlari is shown; with neither, or with an
+            ' empty HataKodlari, IslemKodu alone.
+            If Not response.HataKodlari Is Nothing AndAlso response.HataKodlari.Count > 0 Then
                 MessageBox.Show(String.Format("Hata Kodu : {0}, Hata Mesajı : {1}", response.HataKodlari(0).HataKodu, response.HataKodlari(0).Mesaj))
             Else
                 MessageBox.Show(response.IslemKodu)

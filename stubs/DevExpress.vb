@@ -178,7 +178,7 @@ Namespace DevExpress.XtraGrid
 End Namespace
 
 Namespace DevExpress.XtraGrid.Columns
-    ''' <summary>A filter of the form "[Field] LIKE 'text%'": a prefix match on the field's text.</summary>
+    ''' <summary>A filter of the form "[Field] = value".</summary>
     Public Class ColumnFilterInfo
         Public ReadOnly Property FilterString As String
 
@@ -353,12 +353,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent CellValueChanged(Me, New Base.CellValueChangedEventArgs(rowHandle, column, value))
         End Sub
 
-        ''' <summary>The row filter of the columns' "[Field] LIKE 'text%'" filters.</summary>
+        ''' <summary>The row filter of the columns' "[Field] = value" filters.</summary>
         Friend Function Filter() As String
             Dim parts As New List(Of String)
             For Each column In Columns.Where(Function(c) c.FilterInfo IsNot Nothing)
-                Dim m = System.Text.RegularExpressions.Regex.Match(column.FilterInfo.FilterString, "^\[(\w+)\] LIKE '(.*)%'$")
-                If m.Success Then parts.Add(String.Format("Convert([{0}], 'System.String') LIKE '{1}%'", m.Groups(1).Value, m.Groups(2).Value.Replace("*", "[*]")))
+                Dim m = System.Text.RegularExpressions.Regex.Match(column.FilterInfo.FilterString, "^\[(\w+)\] = (\d+)$")
+                If m.Success Then parts.Add(String.Format("[{0}] = {1}", m.Groups(1).Value, m.Groups(2).Value))
             Next
             Return String.Join(" AND ", parts)
         End Function

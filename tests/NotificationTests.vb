@@ -30,6 +30,8 @@ Public Class NotificationTests
     Public Sub DagitSpreadsTheRemainingQuantityAndGivesTheRoundingRemainderToOneBranch()
         Using main = Owner()
             Use(Of BildirimSorguPresenter)(main.btnBildirimSorgula, Sub(f)
+                                                                       ' Before a query there is nothing to distribute.
+                                                                       f.Button1.PerformClick()
                                                                        Query(f, 2026000201)
                                                                        Assert.False(f.Button2.Enabled)
                                                                        Assert.Equal({"Kalan Miktarları Şubelere Dağıtmak İstediğinize Emin misiniz...?", "İşlem Tamamlandı"}, Replies(f.Button1, "Yes", "OK"))
@@ -82,6 +84,7 @@ Public Class NotificationTests
                                                                        Query(f, 2026000101)
                                                                        Assert.Equal("DOM001", f.GridView1.GetDataRow(0)("MalinKodu"))
                                                                        Assert.Equal(24.9D, CDec(f.GridView1.GetDataRow(0)("MalinSatisFiyati")))
+                                                                       Assert.Equal("21.5", f.GridControl1.Rows(0).Cells("MalinEskiFiyati").FormattedValue)
                                                                    End Sub)
         End Using
     End Sub
@@ -106,20 +109,26 @@ Public Class NotificationTests
     Public Sub EtiketPreviewsALabelOfTheSelectedRowWithItsProducer()
         Dim report = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "Formlar", "Etiket", "JALTAZO_Etiket.frx"))
         Dim labels As DataTable = Nothing
+        Dim preview As Action(Of BildirimSorguPresenter) = Sub(f)
+                                                               WhenShown("Rapor Seç...", Sub(dialog)
+                                                                                              WhenShown("ReportPreview", Sub(shown)
+                                                                                                                             labels = CType(shown.Controls.OfType(Of DataGridView).First.DataSource, DataTable).Copy
+                                                                                                                             shown.Close()
+                                                                                                                         End Sub)
+                                                                                              Dim all = Descendants(dialog)
+                                                                                              all.OfType(Of ComboBox).First(Function(c) c.Text.EndsWith("JALTAZO_Etiket.frx")).Text = report
+                                                                                              all.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                                                                                          End Sub)
+                                                               f.Button3.PerformClick()
+                                                           End Sub
         Using main = SignedIn()
             Use(Of BildirimSorguPresenter)(main.btnBildirimSorgula, Sub(f)
                                                                        f.cmbKunyeTuru.SelectedIndex = 1
+                                                                       ' Before a query there are no labels.
+                                                                       preview(f)
+                                                                       Assert.Equal(0, labels.Rows.Count)
                                                                        Query(f, 2026000101)
-                                                                       WhenShown("Rapor Seç...", Sub(dialog)
-                                                                                                      WhenShown("ReportPreview", Sub(preview)
-                                                                                                                                     labels = CType(preview.Controls.OfType(Of DataGridView).First.DataSource, DataTable).Copy
-                                                                                                                                     preview.Close()
-                                                                                                                                 End Sub)
-                                                                                                      Dim all = Descendants(dialog)
-                                                                                                      all.OfType(Of ComboBox).First(Function(c) c.Text.EndsWith("JALTAZO_Etiket.frx")).Text = report
-                                                                                                      all.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                                                                                                  End Sub)
-                                                                       f.Button3.PerformClick()
+                                                                       preview(f)
                                                                    End Sub)
         End Using
         Dim label = labels.Rows.Cast(Of DataRow).Single

@@ -181,7 +181,7 @@ Public Class RegistryService
             .GidecekYerTuruId = k.@GidecekYerTuruId, .KalanMiktar = Val(k.@KalanMiktar), .MalinMiktari = Val(k.@Miktar), .MalinKodNo = k.@UrunId,
             .MalinAdi = Ad(data.<Urun>, k.@UrunId), .MalinCinsKodNo = k.@CinsId, .MalinCinsi = Ad(data...<Cins>, k.@CinsId), .MalinTuruKodNo = k.@UretimSekliId,
             .MalinTuru = Ad(data.<UretimSekli>, k.@UretimSekliId), .MiktarBirimId = k.@BirimId, .MiktarBirimiAd = Ad(data.<Birim>, k.@BirimId),
-            .MalinSahibiTcKimlikVergiNo = k.@MalinSahibi, .UreticiTcKimlikVergiNo = k.@Uretici}
+            .MalinSahibiTcKimlikVergiNo = k.@MalinSahibi, .UreticiTcKimlikVergiNo = k.@Uretici, .MalinEskiFiyati = Val(k.@EskiFiyat)}
     End Function
 
     Public Function BildirimServisReferansKunyeler(request As B.BaseRequestMessageOf_ReferansKunyeIstek) As B.BaseResponseMessageOf_ReferansKunyeCevap Implements B.IBildirimService.BildirimServisReferansKunyeler
