@@ -116,4 +116,45 @@ Public Class RegistryTests
                                                                          End Sub)
         End Using
     End Sub
+
+    ''' <summary>Reads a contract from the service's XML and writes it out again as it would be sent back.</summary>
+    Private Function Resend(contract As Type, xml As String, ByRef received As Object) As String
+        Dim serializer As New Runtime.Serialization.DataContractSerializer(contract)
+        received = serializer.ReadObject(System.Xml.XmlReader.Create(New IO.StringReader(xml)))
+        Dim written As New IO.StringWriter
+        Using writer = System.Xml.XmlWriter.Create(written)
+            serializer.WriteObject(writer, received)
+        End Using
+        Return written.ToString
+    End Function
+
+    <Fact>
+    Public Sub ContractsKeepUnknownElementsReportChangesAndReadPricesUnderAnyCulture()
+        For Each contract In {GetType(BildirimServiceReference.BildirimTurleriIstek), GetType(BildirimServiceReference.ErrorModel), GetType(GenelServiceReference.IllerIstek), GetType(GenelServiceReference.ErrorModel), GetType(GenelServiceReference.IllerCevap)}
+            Dim name = CType(contract.GetCustomAttributes(GetType(Runtime.Serialization.DataContractAttribute), False)(0), Runtime.Serialization.DataContractAttribute)
+            Dim received As Object = Nothing
+            Assert.Contains("<Yeni>7</Yeni>", Resend(contract, String.Format("<{0} xmlns=""{1}""><Yeni>7</Yeni></{0}>", name.Name, name.Namespace), received).Replace(" xmlns=""" & name.Namespace & """", ""))
+            ' A grid bound to the replies sees a changed value.
+            If contract.GetProperty("HataKodu") IsNot Nothing Then
+                Dim bound = CType(Activator.CreateInstance(GetType(ComponentModel.BindingList(Of )).MakeGenericType(contract)), ComponentModel.IBindingList)
+                bound.Add(received)
+                Dim changes = 0
+                AddHandler bound.ListChanged, Sub(sender, e) If e.ListChangedType = ComponentModel.ListChangedType.ItemChanged Then changes += 1
+                received.HataKodu = 5
+                Assert.Equal(1, changes)
+            End If
+        Next
+
+        ' A price read from a reply under one culture keeps its value under another.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Dim etiket As Object = Nothing
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("tr-TR")
+            Resend(GetType(BildirimServiceReference.BildirimEtiketDTO), "<BildirimEtiketDTO xmlns=""http://schemas.datacontract.org/2004/07/ELVEDOR.JALTAZO.Bildirim.Model""><MalinEskiFiyati>14.25</MalinEskiFiyati><MalinSatisFiyati>12.5</MalinSatisFiyati></BildirimEtiketDTO>", etiket)
+            Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
+            Assert.Equal({14.25D, 12.5D}, {CDec(etiket.MalinEskiFiyati), CDec(etiket.MalinSatisFiyati)})
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
 End Class

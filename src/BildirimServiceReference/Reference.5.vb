@@ -12,6 +12,7 @@ Namespace BildirimServiceReference
      System.SerializableAttribute()>  _
     Public Class BildirimSorguDTO
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         ''' <summary>
         ''' Keeps the unknown-member store out of binary serialization driven by the Serializable
@@ -117,7 +118,7 @@ Namespace BildirimServiceReference
         ''' data members.
         ''' </summary>
         <Global.System.ComponentModel.Browsable(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -508,7 +509,7 @@ Namespace BildirimServiceReference
         ''' Raised on every setter that changes a value. When no handler is attached, RaiseEvent
         ''' does nothing.
         ''' </summary>
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         ''' <summary>
         ''' The name passed in must match the property name exactly; a mistyped string still raises
@@ -529,6 +530,7 @@ Namespace BildirimServiceReference
      System.SerializableAttribute()>  _
     Public Class KayitliKisiSorguIstek
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -541,7 +543,7 @@ Namespace BildirimServiceReference
         Private TcKimlikVergiNolarField As System.Collections.Generic.List(Of String)
         
         <Global.System.ComponentModel.Browsable(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -565,7 +567,7 @@ Namespace BildirimServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
@@ -582,6 +584,7 @@ Namespace BildirimServiceReference
      System.SerializableAttribute()>  _
     Public Class KayitliKisiSorguCevap
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -607,7 +610,7 @@ Namespace BildirimServiceReference
         Private TcKimlikVergiNolarField As System.Collections.Generic.List(Of KayitliKisiSorguDTO)
         
         <Global.System.ComponentModel.Browsable(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -656,7 +659,7 @@ Namespace BildirimServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
@@ -673,6 +676,7 @@ Namespace BildirimServiceReference
      System.SerializableAttribute()>  _
     Public Class KayitliKisiSorguDTO
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -694,7 +698,7 @@ Namespace BildirimServiceReference
         Private TcKimlikVergiNoField As String
         
         <Global.System.ComponentModel.Browsable(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -744,7 +748,7 @@ Namespace BildirimServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))

@@ -17,6 +17,7 @@ Namespace BildirimServiceReference
         "act")>  _
     Public Class TopluKunyeIstek
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         ''' <summary>
         ''' NonSerialized keeps this field out of the formatter path opened by
@@ -47,7 +48,7 @@ Namespace BildirimServiceReference
         ''' setters, this one raises no change event.
         ''' </summary>
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -109,7 +110,7 @@ Namespace BildirimServiceReference
         ''' Raised after the field already holds the new value, so handlers read the new value.
         ''' Handlers run synchronously on the thread that called the setter.
         ''' </summary>
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         ''' <summary>
         ''' The name passed in must match the property name exactly. If a property is renamed
@@ -132,6 +133,7 @@ Namespace BildirimServiceReference
         "act")>  _
     Public Class TopluKunyeCevap
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -150,7 +152,7 @@ Namespace BildirimServiceReference
         Private MesajField As String
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -204,7 +206,7 @@ Namespace BildirimServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
@@ -221,6 +223,7 @@ Namespace BildirimServiceReference
      System.Runtime.Serialization.DataContractAttribute(Name:="TopluKunyeDTO", [Namespace]:="http://schemas.datacontract.org/2004/07/ELVEDOR.JALTAZO.Bildirim.Model")>  _
     Public Class TopluKunyeDTO
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         ''' <summary>
         ''' Holds members the service sends that this type does not declare. The setter raises no
@@ -300,7 +303,7 @@ Namespace BildirimServiceReference
         Private TcKimlikVergiNoField As String
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -535,7 +538,7 @@ Namespace BildirimServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
@@ -553,6 +556,7 @@ Namespace BildirimServiceReference
         "act")>  _
     Public Class BildirimEtiketIstek
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -586,7 +590,7 @@ Namespace BildirimServiceReference
         Private MalinSahibiTcKimlikNoField As String
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -691,7 +695,7 @@ Namespace BildirimServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
@@ -709,6 +713,7 @@ Namespace BildirimServiceReference
         "act")>  _
     Public Class BildirimEtiketCevap
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -727,7 +732,7 @@ Namespace BildirimServiceReference
         Private MesajField As String
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -777,7 +782,7 @@ Namespace BildirimServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))

@@ -14,6 +14,7 @@ Namespace BildirimServiceReference
      System.SerializableAttribute()>  _
     Public Class BildirimEtiketDTO
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         ''' <summary>
         ''' Kept out of binary serialization by NonSerialized. It is only reachable through the
@@ -37,10 +38,10 @@ Namespace BildirimServiceReference
         Private MalinKoduField As String
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private MalinSatisFiyatiField As String
+        Private MalinSatisFiyatiField As Decimal
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
-        Private MalinEskiFiyatiField As String
+        Private MalinEskiFiyatiField As Decimal
         
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
         Private MalinCinsAdiField As String
@@ -68,7 +69,7 @@ Namespace BildirimServiceReference
         ''' an element of the contract.
         ''' </summary>
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -125,26 +126,16 @@ Namespace BildirimServiceReference
         End Property
         
         ''' <summary>
-        ''' The price is held in memory as text but exposed and serialized as Decimal. The
-        ''' serializer reads and writes through this property, so every value on the wire passes
-        ''' through the CStr and CDec conversions below.
+        ''' The price is held and serialized as Decimal, so it reads back the same under any culture.
         ''' </summary>
         <System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property MalinSatisFiyati() As Decimal
             Get
-                ' Parses the stored text with the current culture's number format. Text written by
-                ' CStr under the same culture reads back unchanged. For example, 12.5 is stored as
-                ' "12.5", or as "12,5" where the decimal separator is a comma, and returns 12.5.
-                Return CDec(Me.MalinSatisFiyatiField)
+                Return Me.MalinSatisFiyatiField
             End Get
             Set
-                ' A String field and a boxed Decimal are never the same object, so this test
-                ' always passes and the event is raised on every set, even when the price is
-                ' unchanged.
-                If (Object.ReferenceEquals(Me.MalinSatisFiyatiField, value) <> true) Then
-                    ' Text is produced with the current culture, so the culture must be the same
-                    ' when the value is read back through the getter.
-                    Me.MalinSatisFiyatiField = CStr(value)
+                If (Me.MalinSatisFiyatiField.Equals(value) <> true) Then
+                    Me.MalinSatisFiyatiField = value
                     Me.RaisePropertyChanged("MalinSatisFiyati")
                 End If
             End Set
@@ -153,15 +144,11 @@ Namespace BildirimServiceReference
         <System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property MalinEskiFiyati() As Decimal
             Get
-                ' Parses the text stored by the setter with the current culture, in the same way
-                ' as MalinSatisFiyati.
-                Return CDec(Me.MalinEskiFiyatiField)
+                Return Me.MalinEskiFiyatiField
             End Get
             Set
-                ' Same as MalinSatisFiyati: the test always passes because the field is a String
-                ' and value is a Decimal, so every set stores the text and raises the event.
-                If (Object.ReferenceEquals(Me.MalinEskiFiyatiField, value) <> true) Then
-                    Me.MalinEskiFiyatiField = CStr(value)
+                If (Me.MalinEskiFiyatiField.Equals(value) <> true) Then
+                    Me.MalinEskiFiyatiField = value
                     Me.RaisePropertyChanged("MalinEskiFiyati")
                 End If
             End Set
@@ -270,7 +257,7 @@ Namespace BildirimServiceReference
         ''' With no handler attached, RaiseEvent does nothing, so setters work without any
         ''' subscriber.
         ''' </summary>
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         ''' <summary>
         ''' The argument must match a property name exactly, because listeners use the text to
@@ -292,12 +279,13 @@ Namespace BildirimServiceReference
      System.SerializableAttribute()>  _
     Public Class BelgeTipleriIstek
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -306,7 +294,7 @@ Namespace BildirimServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
@@ -322,6 +310,7 @@ Namespace BildirimServiceReference
      System.SerializableAttribute()>  _
     Public Class BelgeTipleriCevap
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -344,7 +333,7 @@ Namespace BildirimServiceReference
         Private MesajField As String
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -394,7 +383,7 @@ Namespace BildirimServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
@@ -411,6 +400,7 @@ Namespace BildirimServiceReference
      System.SerializableAttribute()>  _
     Public Class BelgeTipiDTO
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -422,7 +412,7 @@ Namespace BildirimServiceReference
         Private IdField As Integer
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -457,7 +447,7 @@ Namespace BildirimServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))

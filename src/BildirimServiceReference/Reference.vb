@@ -14,6 +14,7 @@ Namespace BildirimServiceReference
      System.SerializableAttribute()>  _
     Public Class BildirimTurleriIstek
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         ''' <summary>
         ''' Left out of binary serialization. Only the data contract serializer fills this field.
@@ -22,7 +23,7 @@ Namespace BildirimServiceReference
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -31,7 +32,7 @@ Namespace BildirimServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             ' Copies the handler to a local first, so a subscriber removed between the check and
@@ -53,6 +54,7 @@ Namespace BildirimServiceReference
      System.SerializableAttribute()>  _
     Public Class ErrorModel
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -67,7 +69,7 @@ Namespace BildirimServiceReference
         Private MesajField As String
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -105,7 +107,7 @@ Namespace BildirimServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent

@@ -12,6 +12,7 @@ Namespace UrunServiceReference
      System.SerializableAttribute()>  _
     Public Class UretimSekilleriIstek
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         ''' <summary>
         ''' NonSerialized keeps this holder out of the class's Serializable formatting. Only members
@@ -24,7 +25,7 @@ Namespace UrunServiceReference
         ''' Hidden from property grids because it holds no value a user would edit.
         ''' </summary>
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -33,7 +34,7 @@ Namespace UrunServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         ''' <summary>
         ''' Raising an event with no handler attached does nothing, so this can be called before
@@ -55,6 +56,7 @@ Namespace UrunServiceReference
      System.SerializableAttribute()>  _
     Public Class UretimSekilleriCevap
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -77,7 +79,7 @@ Namespace UrunServiceReference
         Private UretimSekilleriField As System.Collections.Generic.List(Of UretimSekliDTO)
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -132,7 +134,7 @@ Namespace UrunServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New Global.System.ComponentModel.PropertyChangedEventArgs(propertyName))
@@ -149,6 +151,7 @@ Namespace UrunServiceReference
      System.SerializableAttribute()>  _
     Public Class UretimSekliDTO
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -160,7 +163,7 @@ Namespace UrunServiceReference
         Private UretimSekliAdiField As String
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -195,7 +198,7 @@ Namespace UrunServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New Global.System.ComponentModel.PropertyChangedEventArgs(propertyName))
@@ -212,6 +215,7 @@ Namespace UrunServiceReference
      System.SerializableAttribute()>  _
     Public Class UrunCinsleriIstek
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -220,7 +224,7 @@ Namespace UrunServiceReference
         Private UrunIdField As Integer
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -242,7 +246,7 @@ Namespace UrunServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New Global.System.ComponentModel.PropertyChangedEventArgs(propertyName))
@@ -259,6 +263,7 @@ Namespace UrunServiceReference
      System.SerializableAttribute()>  _
     Public Class UrunCinsleriCevap
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -273,7 +278,7 @@ Namespace UrunServiceReference
         Private UrunCinsleriField As System.Collections.Generic.List(Of UrunCinsiDTO)
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -321,7 +326,7 @@ Namespace UrunServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New Global.System.ComponentModel.PropertyChangedEventArgs(propertyName))
@@ -338,6 +343,7 @@ Namespace UrunServiceReference
      System.SerializableAttribute()>  _
     Public Class UrunCinsiDTO
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -365,7 +371,7 @@ Namespace UrunServiceReference
         Private UrunKoduField As String
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -452,7 +458,7 @@ Namespace UrunServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New Global.System.ComponentModel.PropertyChangedEventArgs(propertyName))

@@ -10,6 +10,7 @@ Namespace UrunServiceReference
      System.SerializableAttribute()>  _
     Partial Public Class MalinNiteligiIstek
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         ''' <summary>
         ''' Holds reply elements that this contract does not declare, so that they can be sent back
@@ -20,7 +21,7 @@ Namespace UrunServiceReference
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
         
         <System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -29,7 +30,7 @@ Namespace UrunServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         ''' <summary>
         ''' RaiseEvent does nothing when no handler is attached, so calling this with no listeners
@@ -47,6 +48,7 @@ Namespace UrunServiceReference
      System.SerializableAttribute()>  _
     Partial Public Class ErrorModel
         Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
         
         <System.NonSerializedAttribute()>  _
         Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
@@ -64,7 +66,7 @@ Namespace UrunServiceReference
         Private MesajField As String
         
         <Global.System.ComponentModel.BrowsableAttribute(false)>  _
-        Public Property ExtensionData() As Global.System.Runtime.Serialization.ExtensionDataObject
+        Public Property ExtensionData() As Global.System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
             Get
                 Return Me.extensionDataField
             End Get
@@ -104,7 +106,7 @@ Namespace UrunServiceReference
             End Set
         End Property
         
-        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler
+        Public Event PropertyChanged As Global.System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)
             RaiseEvent PropertyChanged(Me, New Global.System.ComponentModel.PropertyChangedEventArgs(propertyName))
