@@ -884,7 +884,6 @@ Public Class BildirimSorguPresenter
             ' Labels are rebuilt from scratch on each run.
             ds_Etiket.Tables(0).Rows.Clear()
 
-            GridView1.ActiveFilterEnabled = False
             ' dataload refreshes ds_e for the end date and the IsyeriTuru 12 branch location.
             ' Producer fields are matched from it by KunyeNo below.
             dataload(dtBitisTarihi.Value, nIlID, nIlceID, nBeldeID)
@@ -926,6 +925,9 @@ Public Class BildirimSorguPresenter
                 Next
             End If
 
+            ' The selected row handles belong to the filtered grid, so the filter is lifted only
+            ' after their rows are read.
+            GridView1.ActiveFilterEnabled = False
             GridView1.ActiveFilterEnabled = True
             report_create_ziyaret(nIslem, sFile)
 

@@ -129,10 +129,16 @@ Public Class NotificationTests
                                                                        Assert.Equal(0, labels.Rows.Count)
                                                                        Query(f, 2026000101)
                                                                        preview(f)
+                                                                       Dim label = labels.Rows.Cast(Of DataRow).Single
+                                                                       Assert.Equal({"2026000101", "DOMATES", "SALKIM", "ALI CIFTCI", "ANTALYA / KUMLUCA", "DOM001"}, {"MalinKunyeNo", "MalinAdi", "MalinCinsAdi", "UreticisininAdUnvani", "UretimYeri", "MalinKodu"}.Select(Function(c) label(c).ToString))
+                                                                       ' Under a Şube filter the label is that of the row selected in the filtered grid.
+                                                                       Query(f, 0)
+                                                                       f.sec_Sube.SelectedValue = 102
+                                                                       f.GridControl1.Rows(0).Selected = True
+                                                                       preview(f)
+                                                                       Assert.Equal("2026000102", labels.Rows.Cast(Of DataRow).Single()("MalinKunyeNo").ToString)
                                                                    End Sub)
         End Using
-        Dim label = labels.Rows.Cast(Of DataRow).Single
-        Assert.Equal({"2026000101", "DOMATES", "SALKIM", "ALI CIFTCI", "ANTALYA / KUMLUCA", "DOM001"}, {"MalinKunyeNo", "MalinAdi", "MalinCinsAdi", "UreticisininAdUnvani", "UretimYeri", "MalinKodu"}.Select(Function(c) label(c).ToString))
     End Sub
 
     Private Function Descendants(control As Control) As IEnumerable(Of Control)
