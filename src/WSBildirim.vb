@@ -1,6 +1,4 @@
-Imports ELVEDOR.JALTAZO.Bildirim.TestApp.Genel
 Imports ELVEDOR.JALTAZO.Bildirim.TestApp.GenelServiceReference
-Imports ELVEDOR.JALTAZO.Bildirim.TestApp.UtilService
 Imports Microsoft.Win32
 Imports System.Data.SqlClient
 Imports System.Windows.Forms
