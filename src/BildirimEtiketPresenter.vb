@@ -8,16 +8,16 @@ Public Class BildirimEtiketPresenter
 
     Private userName As String
     Private password As String
-    Private servicePasssword As String
+    Private servicePassword As String
 
     Public Sub New()
         InitializeComponent()
     End Sub
 
-    Public Sub ShowPresenter(ByVal userName As String, ByVal password As String, ByVal servicePasssword As String)
+    Public Sub ShowPresenter(ByVal userName As String, ByVal password As String, ByVal servicePassword As String)
         Me.userName = userName
         Me.password = password
-        Me.servicePasssword = servicePasssword
+        Me.servicePassword = servicePassword
         Me.ShowDialog()
     End Sub
 
@@ -39,7 +39,7 @@ Public Class BildirimEtiketPresenter
         Dim request = New BaseRequestMessageOf_BildirimEtiketIstek() With { _
              .UserName = Me.userName, _
              .Password = Me.password, _
-             .ServicePassword = Me.servicePasssword, _
+             .ServicePassword = Me.servicePassword, _
              .Istek = New BildirimEtiketIstek() With { _
                 .MalinSahibiTcKimlikNo = Me.userName, _
                 .BildirimTarihi = Me.dtSorguTarihi.Value.Date, _

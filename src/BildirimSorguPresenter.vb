@@ -3,7 +3,7 @@ Imports ELVEDOR.JALTAZO.Bildirim.TestApp.BildirimServiceReference
 Public Class BildirimSorguPresenter
     Dim userName As String
     Dim password As String
-    Dim servicePasssword As String
+    Dim servicePassword As String
 
     Dim list As List(Of BildirimSorguDTO)
     Dim liste As List(Of BildirimEtiketDTO)
@@ -121,7 +121,7 @@ Public Class BildirimSorguPresenter
 
     Private Function GetIsyerleriListesi() As List(Of GenelServiceReference.HalIciIsyeriDTO)
         Service.UserName = userName
-        Service.ServicePassword = servicePasssword
+        Service.ServicePassword = servicePassword
         Service.Password = password
 
         Dim mList As New List(Of GenelServiceReference.HalIciIsyeriDTO)
@@ -143,7 +143,7 @@ Public Class BildirimSorguPresenter
             Dim message As GenelServiceReference.BaseRequestMessageOf_SubelerIstek = New GenelServiceReference.BaseRequestMessageOf_SubelerIstek()
             message.UserName = userName
             message.Password = password
-            message.ServicePassword = servicePasssword
+            message.ServicePassword = servicePassword
             message.Istek = New GenelServiceReference.SubelerIstek()
             message.Istek.TcKimlikVergiNo = TcKimlikNo
 
@@ -180,7 +180,7 @@ Public Class BildirimSorguPresenter
             Dim message As GenelServiceReference.BaseRequestMessageOf_DepolarIstek = New GenelServiceReference.BaseRequestMessageOf_DepolarIstek()
             message.UserName = userName
             message.Password = password
-            message.ServicePassword = servicePasssword
+            message.ServicePassword = servicePassword
             message.Istek = New GenelServiceReference.DepolarIstek()
             message.Istek.TcKimlikVergiNo = userName
 
@@ -201,7 +201,7 @@ Public Class BildirimSorguPresenter
             Dim message As UrunServiceReference.BaseRequestMessageOf_UrunlerIstek = New UrunServiceReference.BaseRequestMessageOf_UrunlerIstek()
             message.UserName = userName
             message.Password = password
-            message.ServicePassword = servicePasssword
+            message.ServicePassword = servicePassword
             message.Istek = New UrunServiceReference.UrunlerIstek()
 
             urunResponse = urunService.UrunServiceUrunler(message)
@@ -216,10 +216,10 @@ Public Class BildirimSorguPresenter
     ''' Credentials are stored before ShowDialog because Load runs inside it and sends them with
     ''' every service call.
     ''' </summary>
-    Public Sub ShowPresenter(ByVal userName As String, ByVal password As String, ByVal servicePasssword As String)
+    Public Sub ShowPresenter(ByVal userName As String, ByVal password As String, ByVal servicePassword As String)
         Me.userName = userName
         Me.password = password
-        Me.servicePasssword = servicePasssword
+        Me.servicePassword = servicePassword
         Me.ShowDialog()
     End Sub
 
@@ -253,7 +253,7 @@ Public Class BildirimSorguPresenter
         Dim message As New BaseRequestMessageOf_BildirimSorguIstek
         message.UserName = userName
         message.Password = password
-        message.ServicePassword = servicePasssword
+        message.ServicePassword = servicePassword
         message.Istek = istek
 
         Cursor.Current = Cursors.WaitCursor
@@ -444,7 +444,7 @@ Public Class BildirimSorguPresenter
             ' Service gets the credentials before GetIlListesi reaches it through Service.Genel.
             Service.UserName = userName
             Service.Password = password
-            Service.ServicePassword = servicePasssword
+            Service.ServicePassword = servicePassword
 
             ilList = GetIlListesi()
             Dim ulkeList As List(Of GenelServiceReference.UlkeDTO) = GetUlkeListesi()
@@ -491,7 +491,7 @@ Public Class BildirimSorguPresenter
             Dim message As BaseRequestMessageOf_SifatIstek = New BaseRequestMessageOf_SifatIstek()
             message.UserName = userName
             message.Password = password
-            message.ServicePassword = servicePasssword
+            message.ServicePassword = servicePassword
             message.Istek = New SifatIstek()
 
             response = bildirimService.BildirimServisSifatListesi(message)
@@ -533,7 +533,7 @@ Public Class BildirimSorguPresenter
             Dim message As GenelServiceReference.BaseRequestMessageOf_UlkelerIstek = New GenelServiceReference.BaseRequestMessageOf_UlkelerIstek()
             message.UserName = userName
             message.Password = password
-            message.ServicePassword = servicePasssword
+            message.ServicePassword = servicePassword
             message.Istek = New GenelServiceReference.UlkelerIstek()
 
             Dim genelResponse As GenelServiceReference.BaseResponseMessageOf_UlkelerCevap
@@ -565,7 +565,7 @@ Public Class BildirimSorguPresenter
             Dim message As BaseRequestMessageOf_BildirimTurleriIstek = New BaseRequestMessageOf_BildirimTurleriIstek()
             message.UserName = userName
             message.Password = password
-            message.ServicePassword = servicePasssword
+            message.ServicePassword = servicePassword
             message.Istek = New BildirimTurleriIstek()
 
             response = bildirimService.BildirimServisBildirimTurleri(message)
@@ -584,7 +584,7 @@ Public Class BildirimSorguPresenter
             Dim message As BaseRequestMessageOf_BelgeTipleriIstek = New BaseRequestMessageOf_BelgeTipleriIstek()
             message.UserName = userName
             message.Password = password
-            message.ServicePassword = servicePasssword
+            message.ServicePassword = servicePassword
             message.Istek = New BelgeTipleriIstek()
 
             response = bildirimService.BildirimServisBelgeTipleriListesi(message)
@@ -617,7 +617,7 @@ Public Class BildirimSorguPresenter
             Dim message As UrunServiceReference.BaseRequestMessageOf_UretimSekilleriIstek = New UrunServiceReference.BaseRequestMessageOf_UretimSekilleriIstek()
             message.UserName = userName
             message.Password = password
-            message.ServicePassword = servicePasssword
+            message.ServicePassword = servicePassword
             message.Istek = New UrunServiceReference.UretimSekilleriIstek()
 
             urunResponse = urunService.UrunServiceUretimSekilleri(message)
@@ -643,7 +643,7 @@ Public Class BildirimSorguPresenter
             Dim message As UrunServiceReference.BaseRequestMessageOf_UrunBirimleriIstek = New UrunServiceReference.BaseRequestMessageOf_UrunBirimleriIstek()
             message.UserName = userName
             message.Password = password
-            message.ServicePassword = servicePasssword
+            message.ServicePassword = servicePassword
             message.Istek = New UrunServiceReference.UrunBirimleriIstek()
 
             urunResponse = urunService.UrunServiceUrunBirimleri(message)
@@ -663,7 +663,7 @@ Public Class BildirimSorguPresenter
             Dim message As GenelServiceReference.BaseRequestMessageOf_IsletmeTurleriIstek = New GenelServiceReference.BaseRequestMessageOf_IsletmeTurleriIstek()
             message.UserName = userName
             message.Password = password
-            message.ServicePassword = servicePasssword
+            message.ServicePassword = servicePassword
             message.Istek = New GenelServiceReference.IsletmeTurleriIstek()
 
             genelResponse = genelService.GenelServisIsletmeTurleri(message)
@@ -789,7 +789,7 @@ Public Class BildirimSorguPresenter
         Dim istek As BaseRequestMessageOf_ListOf_BildirimKayitIstek = New BaseRequestMessageOf_ListOf_BildirimKayitIstek()
         istek.UserName = userName
         istek.Password = password
-        istek.ServicePassword = servicePasssword
+        istek.ServicePassword = servicePassword
         istek.Istek = New List(Of BildirimKayitIstek)
 
         Dim ic As Int32 = 0
@@ -981,7 +981,7 @@ Public Class BildirimSorguPresenter
         Dim message As New BaseRequestMessageOf_BildirimEtiketIstek
         message.UserName = userName
         message.Password = password
-        message.ServicePassword = servicePasssword
+        message.ServicePassword = servicePassword
 
         Dim istek As BildirimEtiketIstek
 

@@ -9,16 +9,16 @@ Public Class KayitliKisiSorguPresenter
 
     Private userName As String
     Private password As String
-    Private servicePasssword As String
+    Private servicePassword As String
 
     Public Sub New()
         InitializeComponent()
     End Sub
 
-    Public Sub ShowPresenter(ByVal userName As String, ByVal password As String, ByVal servicePasssword As String)
+    Public Sub ShowPresenter(ByVal userName As String, ByVal password As String, ByVal servicePassword As String)
         Me.userName = userName
         Me.password = password
-        Me.servicePasssword = servicePasssword
+        Me.servicePassword = servicePassword
         Me.ShowDialog()
     End Sub
 
@@ -27,7 +27,7 @@ Public Class KayitliKisiSorguPresenter
         Dim request = New BaseRequestMessageOf_KayitliKisiSorguIstek() With { _
              .UserName = Me.userName, _
              .Password = Me.password, _
-             .ServicePassword = Me.servicePasssword, _
+             .ServicePassword = Me.servicePassword, _
              .Istek = New KayitliKisiSorguIstek() With { _
                 .TcKimlikVergiNolar = txtTcKimlikVergiNolar.Lines.Select(Function(s) s.Trim).Where(Function(s) s <> "").ToList _
               } _

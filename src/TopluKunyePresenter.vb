@@ -5,7 +5,7 @@ Public Class TopluKunyePresenter
 
     Private userName As String
     Private password As String
-    Private servicePasssword As String
+    Private servicePassword As String
 
     Public Sub New()
         InitializeComponent()
@@ -17,7 +17,7 @@ Public Class TopluKunyePresenter
         Dim request = New BaseRequestMessageOf_TopluKunyeIstek() With { _
              .UserName = Me.userName, _
              .Password = Me.password, _
-             .ServicePassword = Me.servicePasssword, _
+             .ServicePassword = Me.servicePassword, _
              .Istek = New TopluKunyeIstek() With { _
                 .AracPlakaNo = Me.txtPlakaNo.Text, _
                 .BelgeNo = Me.txtBelgeNo.Text, _
@@ -58,10 +58,10 @@ Public Class TopluKunyePresenter
     ''' <summary>
     ''' Credentials must be stored before ShowDialog, because every query reads them.
     ''' </summary>
-    Public Sub ShowPresenter(ByVal userName As String, ByVal password As String, ByVal servicePasssword As String)
+    Public Sub ShowPresenter(ByVal userName As String, ByVal password As String, ByVal servicePassword As String)
         Me.userName = userName
         Me.password = password
-        Me.servicePasssword = servicePasssword
+        Me.servicePassword = servicePassword
         Me.ShowDialog()
     End Sub
 
