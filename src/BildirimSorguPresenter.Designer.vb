@@ -35,13 +35,13 @@ Partial Class BildirimSorguPresenter
         Me.cmbKunyeTuru = New System.Windows.Forms.ComboBox()
         Me.label1 = New System.Windows.Forms.Label()
         Me.panel2 = New System.Windows.Forms.Panel()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.btnEtiket = New System.Windows.Forms.Button()
         Me.txt_sBelgeNo = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.btnBildirimYap = New System.Windows.Forms.Button()
         Me.txt_sPlakaNo = New System.Windows.Forms.TextBox()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnDagit = New System.Windows.Forms.Button()
         Me.btnClose = New System.Windows.Forms.Button()
         Me.panel3 = New System.Windows.Forms.Panel()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
@@ -254,13 +254,13 @@ Partial Class BildirimSorguPresenter
         '
         'panel2
         '
-        Me.panel2.Controls.Add(Me.Button3)
+        Me.panel2.Controls.Add(Me.btnEtiket)
         Me.panel2.Controls.Add(Me.txt_sBelgeNo)
         Me.panel2.Controls.Add(Me.Label6)
-        Me.panel2.Controls.Add(Me.Button2)
+        Me.panel2.Controls.Add(Me.btnBildirimYap)
         Me.panel2.Controls.Add(Me.txt_sPlakaNo)
         Me.panel2.Controls.Add(Me.Label5)
-        Me.panel2.Controls.Add(Me.Button1)
+        Me.panel2.Controls.Add(Me.btnDagit)
         Me.panel2.Controls.Add(Me.btnClose)
         Me.panel2.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.panel2.Location = New System.Drawing.Point(0, 535)
@@ -268,15 +268,15 @@ Partial Class BildirimSorguPresenter
         Me.panel2.Size = New System.Drawing.Size(999, 56)
         Me.panel2.TabIndex = 1
         '
-        'Button3
+        'btnEtiket
         '
-        Me.Button3.Enabled = False
-        Me.Button3.Location = New System.Drawing.Point(754, 19)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(123, 29)
-        Me.Button3.TabIndex = 69
-        Me.Button3.Text = "Etiket"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnEtiket.Enabled = False
+        Me.btnEtiket.Location = New System.Drawing.Point(754, 19)
+        Me.btnEtiket.Name = "btnEtiket"
+        Me.btnEtiket.Size = New System.Drawing.Size(123, 29)
+        Me.btnEtiket.TabIndex = 69
+        Me.btnEtiket.Text = "Etiket"
+        Me.btnEtiket.UseVisualStyleBackColor = True
         '
         'txt_sBelgeNo
         '
@@ -297,15 +297,15 @@ Partial Class BildirimSorguPresenter
         Me.Label6.TabIndex = 67
         Me.Label6.Text = "BelgeNo"
         '
-        'Button2
+        'btnBildirimYap
         '
-        Me.Button2.Enabled = False
-        Me.Button2.Location = New System.Drawing.Point(636, 19)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(123, 29)
-        Me.Button2.TabIndex = 66
-        Me.Button2.Text = "Bildirim Yap"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnBildirimYap.Enabled = False
+        Me.btnBildirimYap.Location = New System.Drawing.Point(636, 19)
+        Me.btnBildirimYap.Name = "btnBildirimYap"
+        Me.btnBildirimYap.Size = New System.Drawing.Size(123, 29)
+        Me.btnBildirimYap.TabIndex = 66
+        Me.btnBildirimYap.Text = "Bildirim Yap"
+        Me.btnBildirimYap.UseVisualStyleBackColor = True
         '
         'txt_sPlakaNo
         '
@@ -327,14 +327,14 @@ Partial Class BildirimSorguPresenter
         Me.Label5.TabIndex = 64
         Me.Label5.Text = "Plaka"
         '
-        'Button1
+        'btnDagit
         '
-        Me.Button1.Location = New System.Drawing.Point(4, 19)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(123, 29)
-        Me.Button1.TabIndex = 61
-        Me.Button1.Text = "Dağıt"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnDagit.Location = New System.Drawing.Point(4, 19)
+        Me.btnDagit.Name = "btnDagit"
+        Me.btnDagit.Size = New System.Drawing.Size(123, 29)
+        Me.btnDagit.TabIndex = 61
+        Me.btnDagit.Text = "Dağıt"
+        Me.btnDagit.UseVisualStyleBackColor = True
         '
         'btnClose
         '
@@ -740,8 +740,8 @@ Partial Class BildirimSorguPresenter
     Friend WithEvents colUniqueId As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colUreticiTcKimlikVergiNo As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colAracPlakaNo As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnDagit As System.Windows.Forms.Button
+    Friend WithEvents btnBildirimYap As System.Windows.Forms.Button
     Friend WithEvents txt_sPlakaNo As System.Windows.Forms.TextBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents txt_sBelgeNo As System.Windows.Forms.TextBox
@@ -760,7 +760,7 @@ Partial Class BildirimSorguPresenter
     Friend WithEvents DataColumn10 As System.Data.DataColumn
     Friend WithEvents DataColumn11 As System.Data.DataColumn
     Friend WithEvents DataColumn12 As System.Data.DataColumn
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents btnEtiket As System.Windows.Forms.Button
     Friend WithEvents sec_Sube As System.Windows.Forms.ComboBox
     Private WithEvents Label7 As System.Windows.Forms.Label
     Private WithEvents bsBildirimEtiket As System.Windows.Forms.BindingSource

@@ -68,7 +68,7 @@ Public Class BildirimSorguPresenter
         cmbKunyeTuru.SelectedIndex = 0
         dtBaslangicTarihi.Value = DateTime.Today.Date
         dtBitisTarihi.Value = DateTime.Today.Date
-        ' sube must be filled first, because sorgula, Button1 and btnKaydet_Click all iterate over
+        ' sube must be filled first, because sorgula, btnDagit and btnKaydet_Click all iterate over
         ' it.
         sube = GetSubeList(userName)
         sec_Sube.DataSource = sube
@@ -375,7 +375,7 @@ Public Class BildirimSorguPresenter
 
 #End Region
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub btnDagit_Click(sender As System.Object, e As System.EventArgs) Handles btnDagit.Click
         ' ds gets its first table only from a successful sorgula; before one, nothing is distributed.
         If ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
             If MessageBox.Show("Kalan Miktarları Şubelere Dağıtmak İstediğinize Emin misiniz...?", "Dikkat", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
@@ -404,12 +404,12 @@ Public Class BildirimSorguPresenter
                 MsgBox("İşlem Tamamlandı")
 
                 ' Sending stays disabled until a distribution has filled the branch columns.
-                Button2.Enabled = True
+                btnBildirimYap.Enabled = True
             End If
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+    Private Sub btnBildirimYap_Click(sender As System.Object, e As System.EventArgs) Handles btnBildirimYap.Click
         If Trim(txt_sPlakaNo.Text) = "" Then
             MsgBox("Plaka Boş Bırakamazsınız", MsgBoxStyle.Critical, "Dikkat")
         Else
@@ -961,7 +961,7 @@ Public Class BildirimSorguPresenter
         rpt = Nothing
     End Sub
 
-    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+    Private Sub btnEtiket_Click(sender As System.Object, e As System.EventArgs) Handles btnEtiket.Click
         raporla_ziyaret(0)
     End Sub
 
@@ -1039,9 +1039,9 @@ Public Class BildirimSorguPresenter
     ''' </summary>
     Private Sub cmbKunyeTuru_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbKunyeTuru.SelectedIndexChanged
         If cmbKunyeTuru.SelectedIndex = 0 Then
-            Button3.Enabled = False
+            btnEtiket.Enabled = False
         ElseIf cmbKunyeTuru.SelectedIndex = 1 Then
-            Button3.Enabled = True
+            btnEtiket.Enabled = True
         End If
     End Sub
 

@@ -48,9 +48,9 @@ Partial Class TopluKunyePresenter
         Me.BelgeNo = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.BelgeTipiAdi = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Panel2 = New System.Windows.Forms.Panel()
-        Me.Button3 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnVazgec = New System.Windows.Forms.Button()
+        Me.btnTamam = New System.Windows.Forms.Button()
+        Me.btnEntegreEt = New System.Windows.Forms.Button()
         Me.panel1.SuspendLayout()
         CType(Me.bsTopluKunye, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.dataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -253,41 +253,41 @@ Partial Class TopluKunyePresenter
         '
         'Panel2
         '
-        Me.Panel2.Controls.Add(Me.Button3)
-        Me.Panel2.Controls.Add(Me.Button2)
-        Me.Panel2.Controls.Add(Me.Button1)
+        Me.Panel2.Controls.Add(Me.btnVazgec)
+        Me.Panel2.Controls.Add(Me.btnTamam)
+        Me.Panel2.Controls.Add(Me.btnEntegreEt)
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Panel2.Location = New System.Drawing.Point(0, 543)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(999, 48)
         Me.Panel2.TabIndex = 3
         '
-        'Button3
+        'btnVazgec
         '
-        Me.Button3.Location = New System.Drawing.Point(883, 13)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(107, 23)
-        Me.Button3.TabIndex = 2
-        Me.Button3.Text = "&Vazgeç"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnVazgec.Location = New System.Drawing.Point(883, 13)
+        Me.btnVazgec.Name = "btnVazgec"
+        Me.btnVazgec.Size = New System.Drawing.Size(107, 23)
+        Me.btnVazgec.TabIndex = 2
+        Me.btnVazgec.Text = "&Vazgeç"
+        Me.btnVazgec.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnTamam
         '
-        Me.Button2.Location = New System.Drawing.Point(776, 13)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(107, 23)
-        Me.Button2.TabIndex = 1
-        Me.Button2.Text = "&Tamam"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnTamam.Location = New System.Drawing.Point(776, 13)
+        Me.btnTamam.Name = "btnTamam"
+        Me.btnTamam.Size = New System.Drawing.Size(107, 23)
+        Me.btnTamam.TabIndex = 1
+        Me.btnTamam.Text = "&Tamam"
+        Me.btnTamam.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnEntegreEt
         '
-        Me.Button1.Location = New System.Drawing.Point(16, 13)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(107, 23)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "&Entegre Et"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnEntegreEt.Location = New System.Drawing.Point(16, 13)
+        Me.btnEntegreEt.Name = "btnEntegreEt"
+        Me.btnEntegreEt.Size = New System.Drawing.Size(107, 23)
+        Me.btnEntegreEt.TabIndex = 0
+        Me.btnEntegreEt.Text = "&Entegre Et"
+        Me.btnEntegreEt.UseVisualStyleBackColor = True
         '
         'TopluKunyePresenter
         '
@@ -337,7 +337,7 @@ Partial Class TopluKunyePresenter
     Private BelgeTipiAdi As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents btnSorgula As System.Windows.Forms.Button
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnVazgec As System.Windows.Forms.Button
+    Friend WithEvents btnTamam As System.Windows.Forms.Button
+    Friend WithEvents btnEntegreEt As System.Windows.Forms.Button
 End Class

@@ -26,8 +26,8 @@ Partial Class WSBildirim
         Me.textboxUserName = New System.Windows.Forms.TextBox()
         Me.textBoxPassword = New System.Windows.Forms.TextBox()
         Me.textBoxCode = New System.Windows.Forms.TextBox()
-        Me.btnLogin = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnEtiket = New System.Windows.Forms.Button()
+        Me.btnTopluKunye = New System.Windows.Forms.Button()
         Me.btnBildirimSorgula = New System.Windows.Forms.Button()
         Me.btnKayitliKisiSorgula = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -37,7 +37,7 @@ Partial Class WSBildirim
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
-        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.grpHalIslemleri = New DevExpress.XtraEditors.GroupControl()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.GroupControl2 = New DevExpress.XtraEditors.GroupControl()
         Me.LabelControl42 = New DevExpress.XtraEditors.LabelControl()
@@ -57,7 +57,7 @@ Partial Class WSBildirim
         Me.Label45 = New DevExpress.XtraEditors.LabelControl()
         Me.sec_bOtomatikEnter = New System.Windows.Forms.CheckBox()
         Me.txt_dateformat = New System.Windows.Forms.TextBox()
-        Me.Button16 = New System.Windows.Forms.Button()
+        Me.btnBaglan = New System.Windows.Forms.Button()
         Me.txt_sBarcodestd = New System.Windows.Forms.TextBox()
         Me.txt_sFiyatM = New System.Windows.Forms.TextBox()
         Me.txt_sFiyatA = New System.Windows.Forms.TextBox()
@@ -73,8 +73,8 @@ Partial Class WSBildirim
         Me.Label29 = New DevExpress.XtraEditors.LabelControl()
         Me.txt_sqlDatabase = New System.Windows.Forms.TextBox()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GroupControl1.SuspendLayout()
+        CType(Me.grpHalIslemleri, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.grpHalIslemleri.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
         CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupControl2.SuspendLayout()
@@ -108,23 +108,23 @@ Partial Class WSBildirim
         Me.textBoxCode.TabIndex = 2
         Me.textBoxCode.Text = "SERVICE_CODE_PLACEHOLDER"
         '
-        'btnLogin
+        'btnEtiket
         '
-        Me.btnLogin.Location = New System.Drawing.Point(53, 24)
-        Me.btnLogin.Name = "btnLogin"
-        Me.btnLogin.Size = New System.Drawing.Size(200, 100)
-        Me.btnLogin.TabIndex = 3
-        Me.btnLogin.Text = "Etiket"
-        Me.btnLogin.UseVisualStyleBackColor = True
+        Me.btnEtiket.Location = New System.Drawing.Point(53, 24)
+        Me.btnEtiket.Name = "btnEtiket"
+        Me.btnEtiket.Size = New System.Drawing.Size(200, 100)
+        Me.btnEtiket.TabIndex = 3
+        Me.btnEtiket.Text = "Etiket"
+        Me.btnEtiket.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnTopluKunye
         '
-        Me.Button1.Location = New System.Drawing.Point(259, 24)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(200, 100)
-        Me.Button1.TabIndex = 4
-        Me.Button1.Text = "Toplu Künye"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnTopluKunye.Location = New System.Drawing.Point(259, 24)
+        Me.btnTopluKunye.Name = "btnTopluKunye"
+        Me.btnTopluKunye.Size = New System.Drawing.Size(200, 100)
+        Me.btnTopluKunye.TabIndex = 4
+        Me.btnTopluKunye.Text = "Toplu Künye"
+        Me.btnTopluKunye.UseVisualStyleBackColor = True
         '
         'btnBildirimSorgula
         '
@@ -210,18 +210,18 @@ Partial Class WSBildirim
         Me.StatusStrip1.TabIndex = 13
         Me.StatusStrip1.Text = "StatusStrip1"
         '
-        'GroupControl1
+        'grpHalIslemleri
         '
-        Me.GroupControl1.Controls.Add(Me.btnLogin)
-        Me.GroupControl1.Controls.Add(Me.Button1)
-        Me.GroupControl1.Controls.Add(Me.btnBildirimSorgula)
-        Me.GroupControl1.Controls.Add(Me.btnKayitliKisiSorgula)
-        Me.GroupControl1.Enabled = False
-        Me.GroupControl1.Location = New System.Drawing.Point(12, 408)
-        Me.GroupControl1.Name = "GroupControl1"
-        Me.GroupControl1.Size = New System.Drawing.Size(506, 228)
-        Me.GroupControl1.TabIndex = 14
-        Me.GroupControl1.Text = "Hal İşlemleri"
+        Me.grpHalIslemleri.Controls.Add(Me.btnEtiket)
+        Me.grpHalIslemleri.Controls.Add(Me.btnTopluKunye)
+        Me.grpHalIslemleri.Controls.Add(Me.btnBildirimSorgula)
+        Me.grpHalIslemleri.Controls.Add(Me.btnKayitliKisiSorgula)
+        Me.grpHalIslemleri.Enabled = False
+        Me.grpHalIslemleri.Location = New System.Drawing.Point(12, 408)
+        Me.grpHalIslemleri.Name = "grpHalIslemleri"
+        Me.grpHalIslemleri.Size = New System.Drawing.Size(506, 228)
+        Me.grpHalIslemleri.TabIndex = 14
+        Me.grpHalIslemleri.Text = "Hal İşlemleri"
         '
         'GroupBox3
         '
@@ -243,7 +243,7 @@ Partial Class WSBildirim
         Me.GroupBox3.Controls.Add(Me.Label45)
         Me.GroupBox3.Controls.Add(Me.sec_bOtomatikEnter)
         Me.GroupBox3.Controls.Add(Me.txt_dateformat)
-        Me.GroupBox3.Controls.Add(Me.Button16)
+        Me.GroupBox3.Controls.Add(Me.btnBaglan)
         Me.GroupBox3.Controls.Add(Me.txt_sBarcodestd)
         Me.GroupBox3.Controls.Add(Me.txt_sFiyatM)
         Me.GroupBox3.Controls.Add(Me.txt_sFiyatA)
@@ -431,14 +431,14 @@ Partial Class WSBildirim
         Me.txt_dateformat.TabIndex = 57
         Me.txt_dateformat.Text = "MDY"
         '
-        'Button16
+        'btnBaglan
         '
-        Me.Button16.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Button16.Location = New System.Drawing.Point(78, 232)
-        Me.Button16.Name = "Button16"
-        Me.Button16.Size = New System.Drawing.Size(160, 23)
-        Me.Button16.TabIndex = 56
-        Me.Button16.Text = "&Bağlan"
+        Me.btnBaglan.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.btnBaglan.Location = New System.Drawing.Point(78, 232)
+        Me.btnBaglan.Name = "btnBaglan"
+        Me.btnBaglan.Size = New System.Drawing.Size(160, 23)
+        Me.btnBaglan.TabIndex = 56
+        Me.btnBaglan.Text = "&Bağlan"
         '
         'txt_sBarcodestd
         '
@@ -572,7 +572,7 @@ Partial Class WSBildirim
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(535, 659)
         Me.Controls.Add(Me.GroupBox3)
-        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.grpHalIslemleri)
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label4)
@@ -582,8 +582,8 @@ Partial Class WSBildirim
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "DrasaLio"
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.GroupControl1.ResumeLayout(False)
+        CType(Me.grpHalIslemleri, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.grpHalIslemleri.ResumeLayout(False)
         Me.GroupBox3.ResumeLayout(False)
         Me.GroupBox3.PerformLayout()
         CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).EndInit()
@@ -598,8 +598,8 @@ Partial Class WSBildirim
     Friend WithEvents textboxUserName As System.Windows.Forms.TextBox
     Friend WithEvents textBoxPassword As System.Windows.Forms.TextBox
     Friend WithEvents textBoxCode As System.Windows.Forms.TextBox
-    Friend WithEvents btnLogin As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnEtiket As System.Windows.Forms.Button
+    Friend WithEvents btnTopluKunye As System.Windows.Forms.Button
     Friend WithEvents btnBildirimSorgula As System.Windows.Forms.Button
     Friend WithEvents btnKayitliKisiSorgula As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
@@ -609,7 +609,7 @@ Partial Class WSBildirim
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
-    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents grpHalIslemleri As DevExpress.XtraEditors.GroupControl
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents LabelControl42 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txt_sGramajGr As DevExpress.XtraEditors.SpinEdit
@@ -628,7 +628,7 @@ Partial Class WSBildirim
     Friend WithEvents Label45 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents sec_bOtomatikEnter As System.Windows.Forms.CheckBox
     Friend WithEvents txt_dateformat As System.Windows.Forms.TextBox
-    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents btnBaglan As System.Windows.Forms.Button
     Friend WithEvents txt_sBarcodestd As System.Windows.Forms.TextBox
     Friend WithEvents txt_sFiyatM As System.Windows.Forms.TextBox
     Friend WithEvents txt_sFiyatA As System.Windows.Forms.TextBox

@@ -19,7 +19,7 @@ Public Class WSBildirim
     Dim sBarcodeStd As String = "27"
     Dim sKullanici As String = "Admin"
     Dim sube As List(Of SubeDTO) = New List(Of SubeDTO)
-    Private Sub btnLogin_Click(sender As Object, e As EventArgs) Handles btnLogin.Click
+    Private Sub btnEtiket_Click(sender As Object, e As EventArgs) Handles btnEtiket.Click
         ' Only this screen sets the shared Service credentials before opening. The other buttons
         ' pass the text box values only as arguments.
         Service.UserName = textboxUserName.Text
@@ -30,16 +30,16 @@ Public Class WSBildirim
         BildirimEtiket.ShowPresenter(textboxUserName.Text, textBoxPassword.Text, textBoxCode.Text)
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btnTopluKunye_Click(sender As Object, e As EventArgs) Handles btnTopluKunye.Click
         Dim Toplu As TopluKunyePresenter = New TopluKunyePresenter
         Toplu.ShowPresenter(textboxUserName.Text, textBoxPassword.Text, textBoxCode.Text)
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnBildirimSorgula.Click
+    Private Sub btnBildirimSorgula_Click(sender As Object, e As EventArgs) Handles btnBildirimSorgula.Click
         BildirimSorguPresenter.ShowPresenter(textboxUserName.Text, textBoxPassword.Text, textBoxCode.Text)
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles btnKayitliKisiSorgula.Click
+    Private Sub btnKayitliKisiSorgula_Click(sender As Object, e As EventArgs) Handles btnKayitliKisiSorgula.Click
         KayitliKisiSorguPresenter.ShowPresenter(textboxUserName.Text, textBoxPassword.Text, textBoxCode.Text)
     End Sub
 
@@ -99,7 +99,7 @@ Public Class WSBildirim
 
             ' The date format is shown only when every key before this line was read. If the Catch
             ' runs earlier, the box keeps its designer text. The Catch neither defaults nor writes
-            ' sDateFormat; only Button16 stores it.
+            ' sDateFormat; only btnBaglan stores it.
             txt_dateformat.Text = KeyCode.sDateFormat
         Catch ex As Exception
             sqlServer = "(LOCAL)"
@@ -167,7 +167,7 @@ Public Class WSBildirim
         txt_sGramajKg.Text = KeyCode.sBarcodeStd_Kg
         txt_sGramajGr.Text = KeyCode.sBarcodeStd_Gr
         txt_sDepo.Text = KeyCode.sDepo
-        ' sMagaza always mirrors sDepo, and Button16 keeps the same pairing.
+        ' sMagaza always mirrors sDepo, and btnBaglan keeps the same pairing.
         KeyCode.sMagaza = KeyCode.sDepo
     End Sub
 
@@ -175,7 +175,7 @@ Public Class WSBildirim
     ''' Copies every box into the fields and KeyCode first, then writes everything to the registry,
     ''' then tests the connection.
     ''' </summary>
-    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
+    Private Sub btnBaglan_Click(sender As Object, e As EventArgs) Handles btnBaglan.Click
         sqlServer = txt_sqlServer.Text
         sqlDatabase = txt_sqlDatabase.Text
         sqlLoginName = txt_sqlLoginName.Text
@@ -229,7 +229,7 @@ Public Class WSBildirim
             Registry.LocalMachine.CreateSubKey("Software").CreateSubKey("FENNOVEL").CreateSubKey("HAL").SetValue("ServicePassword", sifrele(textBoxCode.Text))
         Catch ex As Exception
         End Try
-        ' Only a successful test enables GroupControl1, which starts disabled. A later failed test
+        ' Only a successful test enables grpHalIslemleri, which starts disabled. A later failed test
         ' leaves it enabled.
         login()
     End Sub
@@ -260,7 +260,7 @@ Public Class WSBildirim
     ''' </summary>
     Private Sub login()
         If login_kontrol() = True Then
-            GroupControl1.Enabled = True
+            grpHalIslemleri.Enabled = True
         Else
             MsgBox("Bağlantı Hatası")
         End If

@@ -5,7 +5,7 @@ Public Class DatabaseTests
         Using main = MainWindow()
             main.textBoxPassword.Text = "Sifre1"
             Baglan(main)
-            Assert.True(main.GroupControl1.Enabled)
+            Assert.True(main.grpHalIslemleri.Enabled)
             Assert.Equal("(LOCAL)", Settings("CONNECT").GetValue("SERVER"))
             ' Passwords are stored encrypted, and shown again at the next start.
             Assert.NotEqual("Sifre1", Settings("HAL").GetValue("Password"))
@@ -25,7 +25,7 @@ Public Class DatabaseTests
                                  End Sub)
             Baglan(main, "yanlis")
             Assert.Equal("Bağlantı Hatası", shown)
-            Assert.False(main.GroupControl1.Enabled)
+            Assert.False(main.grpHalIslemleri.Enabled)
             Assert.NotEqual("yanlis", Settings("CONNECT").GetValue("PASSWORD"))
         End Using
         Using main = MainWindow()
@@ -39,8 +39,8 @@ Public Class DatabaseTests
         Using main = MainWindow()
             main.txt_sqlServer.Text = "BASKA"
             main.txt_sGramajKg.Text = ""
-            Assert.Equal({"Kg ve Gr Sayı Olmalıdır"}, Replies(main.Button16, "OK"))
-            Assert.False(main.GroupControl1.Enabled)
+            Assert.Equal({"Kg ve Gr Sayı Olmalıdır"}, Replies(main.btnBaglan, "OK"))
+            Assert.False(main.grpHalIslemleri.Enabled)
         End Using
         Assert.Equal("(LOCAL)", Settings("CONNECT").GetValue("SERVER"))
     End Sub

@@ -16,7 +16,7 @@ Public Class MainWindowTests
             Assert.Equal("11111111111", main.textboxUserName.Text)
             Assert.Equal("MAGAZA", main.txt_sqlDatabase.Text)
             Assert.Equal("YMD", main.txt_dateformat.Text)
-            Assert.False(main.GroupControl1.Enabled)
+            Assert.False(main.grpHalIslemleri.Enabled)
         End Using
 
         ' A missing key gives defaults to its own settings alone; the other key's stored values stay.

@@ -31,13 +31,13 @@ Public Class NotificationTests
         Using main = Owner()
             Use(Of BildirimSorguPresenter)(main.btnBildirimSorgula, Sub(f)
                                                                        ' Before a query there is nothing to distribute.
-                                                                       f.Button1.PerformClick()
+                                                                       f.btnDagit.PerformClick()
                                                                        Query(f, 2026000201)
-                                                                       Assert.False(f.Button2.Enabled)
-                                                                       Assert.Equal({"Kalan Miktarları Şubelere Dağıtmak İstediğinize Emin misiniz...?", "İşlem Tamamlandı"}, Replies(f.Button1, "Yes", "OK"))
+                                                                       Assert.False(f.btnBildirimYap.Enabled)
+                                                                       Assert.Equal({"Kalan Miktarları Şubelere Dağıtmak İstediğinize Emin misiniz...?", "İşlem Tamamlandı"}, Replies(f.btnDagit, "Yes", "OK"))
                                                                        Dim row = f.GridView1.GetDataRow(0)
                                                                        Assert.Equal({33.333, 33.334, 33.333}, {"201", "202", "203"}.Select(Function(c) Math.Round(CDbl(row(c)), 3)))
-                                                                       Assert.True(f.Button2.Enabled)
+                                                                       Assert.True(f.btnBildirimYap.Enabled)
                                                                    End Sub)
         End Using
     End Sub
@@ -47,11 +47,11 @@ Public Class NotificationTests
         Using main = Owner()
             Use(Of BildirimSorguPresenter)(main.btnBildirimSorgula, Sub(f)
                                                                        Query(f, 2026000202)
-                                                                       Replies(f.Button1, "Yes", "OK")
+                                                                       Replies(f.btnDagit, "Yes", "OK")
                                                                        f.txt_sPlakaNo.Text = " "
-                                                                       Assert.Equal({"Plaka Boş Bırakamazsınız"}, Replies(f.Button2, "OK"))
+                                                                       Assert.Equal({"Plaka Boş Bırakamazsınız"}, Replies(f.btnBildirimYap, "OK"))
                                                                        f.txt_sPlakaNo.Text = "34PLK55"
-                                                                       Dim recorded = Replies(f.Button2, "Yes", "OK")(1)
+                                                                       Dim recorded = Replies(f.btnBildirimYap, "Yes", "OK")(1)
                                                                        Assert.Equal(3, Text.RegularExpressions.Regex.Matches(recorded, "bildirimin yeni künye numarası : 20260002\d\d").Count)
                                                                        Assert.Equal(0.0, CDbl(f.GridView1.GetDataRow(0)("KalanMiktar")))
                                                                    End Sub)
@@ -64,10 +64,10 @@ Public Class NotificationTests
             Use(Of BildirimSorguPresenter)(main.btnBildirimSorgula, Sub(f)
                                                                        Query(f, 2026000203)
                                                                        f.txt_sPlakaNo.Text = "34PLK55"
-                                                                       Replies(f.Button1, "Yes", "OK")
+                                                                       Replies(f.btnDagit, "Yes", "OK")
                                                                        ' 20 + 30 + 20 of the 60 left: the third entry finds 10.
                                                                        Edit(f.GridControl1, "202", "30")
-                                                                       Dim lines = Replies(f.Button2, "Yes", "OK")(1).Split({vbNewLine}, StringSplitOptions.RemoveEmptyEntries)
+                                                                       Dim lines = Replies(f.btnBildirimYap, "Yes", "OK")(1).Split({vbNewLine}, StringSplitOptions.RemoveEmptyEntries)
                                                                        Assert.Equal(3, lines.Length)
                                                                        Assert.Contains("yeni künye numarası", lines(1))
                                                                        Assert.EndsWith("hata Kodu : 5, Hata Mesajı : Referans künyenin kalan miktarı yetersiz. Kalan : 10", lines(2))
@@ -119,7 +119,7 @@ Public Class NotificationTests
                                                                                               all.OfType(Of ComboBox).First(Function(c) c.Text.EndsWith("JALTAZO_Etiket.frx")).Text = report
                                                                                               all.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
                                                                                           End Sub)
-                                                               f.Button3.PerformClick()
+                                                               f.btnEtiket.PerformClick()
                                                            End Sub
         Using main = SignedIn()
             Use(Of BildirimSorguPresenter)(main.btnBildirimSorgula, Sub(f)

@@ -3,14 +3,14 @@ Public Class RegistryTests
     <Fact>
     Public Sub TopluKunyeListsTheKunyelerOfAPlateAndDocument()
         Using main = SignedIn()
-            Use(Of TopluKunyePresenter)(main.Button1, Sub(f)
+            Use(Of TopluKunyePresenter)(main.btnTopluKunye, Sub(f)
                                                          Box(f, "txtPlakaNo").Text = "07ABC07"
                                                          Box(f, "txtBelgeNo").Text = "A-1"
                                                          f.btnSorgula.PerformClick()
                                                          Dim grid = DirectCast(Box(f, "dataGridView1"), DataGridView)
                                                          Assert.Equal(2, grid.Rows.Count)
                                                          Assert.Equal("DOMATES", grid.Rows(0).Cells("malinAdiDataGridViewTextBoxColumn").Value)
-                                                         Assert.Equal("Hazır Değil", Message(f.Button1))
+                                                         Assert.Equal("Hazır Değil", Message(f.btnEntegreEt))
                                                      End Sub)
         End Using
     End Sub
@@ -18,13 +18,13 @@ Public Class RegistryTests
     <Fact>
     Public Sub TopluKunyeShowsWrongCredentialsAndRefusedQueries()
         Using main = SignedIn()
-            Use(Of TopluKunyePresenter)(main.Button1, Sub(f)
+            Use(Of TopluKunyePresenter)(main.btnTopluKunye, Sub(f)
                                                          Box(f, "txtPlakaNo").Text = " "
                                                          Box(f, "txtBelgeNo").Text = " "
                                                          Assert.Equal("Hata Kodu : 3, Hata Mesajı : Plaka veya belge numarası giriniz.", Message(f.btnSorgula))
                                                      End Sub)
             main.textBoxPassword.Text = "Yanlis"
-            Use(Of TopluKunyePresenter)(main.Button1, Sub(f)
+            Use(Of TopluKunyePresenter)(main.btnTopluKunye, Sub(f)
                                                          Box(f, "txtPlakaNo").Text = "07ABC07"
                                                          Assert.Equal("Hata Kodu : 11, Hata Mesajı : Lütfen Girdiğiniz Kullanıcı Bilgilerini Kontrol Ediniz.", Message(f.btnSorgula))
                                                      End Sub)
@@ -89,7 +89,7 @@ Public Class RegistryTests
     <Fact>
     Public Sub EtiketListsTheLabelDataOfADestination()
         Using main = SignedIn()
-            Use(Of BildirimEtiketPresenter)(main.btnLogin, Sub(f)
+            Use(Of BildirimEtiketPresenter)(main.btnEtiket, Sub(f)
                                                               f.cmbIl.SelectedValue = 34
                                                               f.cmbIlce.SelectedValue = 3401
                                                               Box(f, "txtPlakaNo").Text = "07ABC07"

@@ -114,7 +114,7 @@ Module Ui
         main.txt_sqlDatabase.Text = "BUSINESS"
         main.txt_sqlLoginName.Text = "SA"
         main.txt_sqlPassword.Text = sqlPassword
-        main.Button16.PerformClick()
+        main.btnBaglan.PerformClick()
     End Sub
 
     Public Function Settings(name As String) As RegistryKey
