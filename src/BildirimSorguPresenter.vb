@@ -31,14 +31,14 @@ Public Class BildirimSorguPresenter
     Private bsGidecegiYerUlke As New BindingSource
     Private bsGidecegiYerIl As New BindingSource
     Private bsGidecegiYerIlce As New BindingSource
-    Private bsGidecekYerBelde As New BindingSource
+    Private bsGidecegiYerBelde As New BindingSource
     Private bsGidecegiYerHalIciIsYeri As New BindingSource
 
     Private nBildirimTuruID As Long = 196
     Private nBelgeTipiID As Long = 207
     Private nSifatID As Long = 8
 
-    Private nIslemtiTuruID As Long = 19
+    Private nIsletmeTuruID As Long = 19
     Private nIsyeriTuruID As Long = 19
 
     Private sKunyeNo As String = ""
@@ -68,8 +68,8 @@ Public Class BildirimSorguPresenter
         cmbKunyeTuru.SelectedIndex = 0
         dtBaslangicTarihi.Value = DateTime.Today.Date
         dtBitisTarihi.Value = DateTime.Today.Date
-        ' sube must be filled first, because sorgula, btnDagit and btnKaydet_Click all iterate over
-        ' it.
+        ' sube must be filled first, because sorgula, btnDagit and bildirimleri_kaydet all iterate
+        ' over it.
         sube = GetSubeList(userName)
         sec_Sube.DataSource = sube
         sec_Sube.ValueMember = "Id"
@@ -78,7 +78,7 @@ Public Class BildirimSorguPresenter
         GetUreticiListesi()
         ' This loads the sifat lists that GetBildirimciBilgileri and GetIkinciKisiBilgileri index
         ' into when sending. If the sifat call fails it returns early and those lists stay unset.
-        btnLogin_Click()
+        listeleri_yukle()
 
         Dim SayacA As Integer = 0
         ' The last branch with IsyeriTuru 12 wins. Its location feeds the label query in dataload
@@ -381,12 +381,12 @@ Public Class BildirimSorguPresenter
             If MessageBox.Show("Kalan Miktarları Şubelere Dağıtmak İstediğinize Emin misiniz...?", "Dikkat", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                 Dim row As DataRow
                 For Each row In ds.Tables(0).Rows
-                    Dim txtKalanMiktar As Decimal = row("KalanMiktar")
+                    Dim dKalanMiktar As Decimal = row("KalanMiktar")
                     ' Each row's KalanMiktar is divided by sube.Count - 2 and rounded to three
                     ' decimals. With KalanMiktar 100 and five list entries the divisor is 3, so
                     ' Miktar is 33.333. With exactly two entries the divisor is zero and the
                     ' Decimal division throws.
-                    Dim Miktar = CDbl(FormatNumber(txtKalanMiktar / (sube.Count - 2), 3))
+                    Dim Miktar = CDbl(FormatNumber(dKalanMiktar / (sube.Count - 2), 3))
 
                     For i = 0 To sube.Count - 1
                         If sube(i).IsyeriTuru = 19 Then
@@ -397,7 +397,7 @@ Public Class BildirimSorguPresenter
                         ' just above. In the example above it receives about 33.333 + 0.001 =
                         ' 33.334.
                         If i = sube.Count - 2 Then
-                            row(sube(i).Id.ToString) = Miktar + (Convert.ToDouble(txtKalanMiktar) - Miktar * (sube.Count - 2))
+                            row(sube(i).Id.ToString) = Miktar + (Convert.ToDouble(dKalanMiktar) - Miktar * (sube.Count - 2))
                         End If
                     Next
                 Next
@@ -414,7 +414,7 @@ Public Class BildirimSorguPresenter
             MsgBox("Plaka Boş Bırakamazsınız", MsgBoxStyle.Critical, "Dikkat")
         Else
             If MessageBox.Show("Miktarları Bildirim Yapmak İstediğinize Emin misiniz...?", "Dikkat", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                btnKaydet_Click()
+                bildirimleri_kaydet()
                 ' Re-querying after sending shows the remaining quantities as the service now
                 ' reports them.
                 sorgula()
@@ -430,7 +430,7 @@ Public Class BildirimSorguPresenter
     End Sub
 
 
-    Private Sub btnLogin_Click()
+    Private Sub listeleri_yukle()
         Cursor.Current = Cursors.WaitCursor
 
         Try
@@ -467,7 +467,7 @@ Public Class BildirimSorguPresenter
             bsGidecegiYerUlke.DataSource = ulkeList
             bsGidecegiYerIl.DataSource = ilList
             bsGidecegiYerIlce.DataSource = GetDefaultIlceListesi()
-            bsGidecekYerBelde.DataSource = GetDefaultBeldeListesi()
+            bsGidecegiYerBelde.DataSource = GetDefaultBeldeListesi()
             bsGidecegiYerHalIciIsYeri.DataSource = GetDefaultHalIciIsyeriListesi()
 
         Finally
@@ -692,7 +692,7 @@ Public Class BildirimSorguPresenter
         kayit.ReferansBildirimKunyeNo = GetReferansKunyeNo(sKunyeNo)
         kayit.BildirimMalBilgileri = GetMalBilgileri(nUlkeID, nUrunCinsi, nUrun, nUretimSekli, nMiktarBirimi, sBelde, sIlce, sIl, nMalinNiteligi, lBirimFiyat, nMiktar)
         ' Destination belde, ilce and il are the fields Load fills from the IsyeriTuru 12 branch.
-        ' The production location comes from the target branch set in btnKaydet_Click.
+        ' The production location comes from the target branch set in bildirimleri_kaydet.
         kayit.MalinGidecekYerBilgileri = GetMalinGidecekYerBilgileri(nUlkeID, nBeldeID, nIlceID, nIlID, nIsyeriTuruID, nBelgeTipiID, nIsyeriID)
         Return kayit
     End Function
@@ -772,9 +772,9 @@ Public Class BildirimSorguPresenter
         gidecekYer.GidecekYerBeldeId = sBelde
         gidecekYer.GidecekYerIlceId = sIlce
         gidecekYer.GidecekYerIlId = sIl
-        ' The business type comes from nIslemtiTuruID and the document type from nBelgeTipiID,
+        ' The business type comes from nIsletmeTuruID and the document type from nBelgeTipiID,
         ' both fields of the form.
-        gidecekYer.GidecekYerIsletmeTuruId = nIslemtiTuruID
+        gidecekYer.GidecekYerIsletmeTuruId = nIsletmeTuruID
         gidecekYer.BelgeNo = If(txt_sBelgeNo.Text = String.Empty, Nothing, txt_sBelgeNo.Text)
         gidecekYer.BelgeTipi = nBelgeTipiID
         Return gidecekYer
@@ -782,7 +782,7 @@ Public Class BildirimSorguPresenter
 
 #End Region
 
-    Private Sub btnKaydet_Click()
+    Private Sub bildirimleri_kaydet()
         Dim response As BaseResponseMessageOf_ListOf_BildirimKayitCevap = Nothing
 
         Dim row As DataRow
@@ -859,7 +859,7 @@ Public Class BildirimSorguPresenter
         End If
     End Sub
 
-    Private Sub raporla_ziyaret(ByVal nIslem As Integer)
+    Private Sub raporla_etiket(ByVal nIslem As Integer)
         Dim ofd As New OpenFileDialog
         With ofd
             .Title = "Rapor Seç..."
@@ -929,12 +929,12 @@ Public Class BildirimSorguPresenter
             ' after their rows are read.
             GridView1.ActiveFilterEnabled = False
             GridView1.ActiveFilterEnabled = True
-            report_create_ziyaret(nIslem, sFile)
+            report_create_etiket(nIslem, sFile)
 
         End If
     End Sub
 
-    Private Sub report_create_ziyaret(ByVal nIslem As Integer, ByVal sFile As String, Optional ByVal kriter As String = "", Optional ByVal bMiktarli As Integer = 1)
+    Private Sub report_create_etiket(ByVal nIslem As Integer, ByVal sFile As String, Optional ByVal kriter As String = "", Optional ByVal bMiktarli As Integer = 1)
 
         Dim rpt As New FastReport.Report
         rpt.Load(sFile)
@@ -962,7 +962,7 @@ Public Class BildirimSorguPresenter
     End Sub
 
     Private Sub btnEtiket_Click(sender As System.Object, e As System.EventArgs) Handles btnEtiket.Click
-        raporla_ziyaret(0)
+        raporla_etiket(0)
     End Sub
 
     Private Sub sec_Sube_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles sec_Sube.SelectedIndexChanged
