@@ -265,7 +265,6 @@ Public Class BildirimSorguPresenter
             Cursor.Current = Cursors.Default
         End Try
 
-        Dim StringB As New System.Text.StringBuilder
         If Not response.Sonuc Is Nothing Then
             If response.Sonuc.HataKodu = 0 Then
                 bsBildirimSorgu.DataSource = response.Sonuc.Bildirimler
@@ -280,7 +279,7 @@ Public Class BildirimSorguPresenter
                 For SayacA = 0 To sube.Count - 1
                     ' Every sube entry, the placeholder included, gets a Double column named after
                     ' its Id. Only IsyeriTuru 19 branches are shown in the grid.
-                    dt.Columns.Add(sube(SayacA).Id.ToString, Type.GetType("System.Double"))
+                    dt.Columns.Add(sube(SayacA).Id.ToString, GetType(Double))
 
                     If Not GridView1.Columns.Contains(GridView1.Columns(sube(SayacA).Id.ToString)) And sube(SayacA).IsyeriTuru = 19 Then
                         GridView1.Columns.AddField(sube(SayacA).Id.ToString)
@@ -496,7 +495,7 @@ Public Class BildirimSorguPresenter
 
             response = bildirimService.BildirimServisSifatListesi(message)
 
-            If response.IslemKodu = "GTBWSRV0000001" Then
+            If response.IslemKodu = ServiceConstants.Global.ServisIslemBasarili Then
                 mList = response.Sonuc.Sifatlar
                 mList.Insert(0, New SifatDTO() With {.Id = 0, .SifatAdi = "Seçiniz"})
                 isSuccess = True
@@ -710,9 +709,7 @@ Public Class BildirimSorguPresenter
     End Function
 
     Private Function GetBildirimTuru(ByVal BildirimTuru As String) As Integer
-        Dim nBildirimTuru As Integer = 0
-        nBildirimTuru = nBildirimTuruID
-        Return nBildirimTuru
+        Return nBildirimTuruID
     End Function
 
     Private Function GetReferansKunyeNo(ByVal nmReferansKunyeNo) As Long
@@ -736,16 +733,11 @@ Public Class BildirimSorguPresenter
                                      ByVal nMiktar As Decimal) As BildirimMalBilgileriDTO
 
         Dim malBilgileri As New BildirimMalBilgileriDTO()
-        Dim nMiktarBirimi_Int As Integer
-
-        ' nMiktarBirimi_Int carries nMalinNiteligi into MalinNiteligi. The unit itself goes to
-        ' MiktarBirimId from nMiktarBirimi.
-        nMiktarBirimi_Int = nMalinNiteligi
 
         malBilgileri.GelenUlkeId = sUlke
         malBilgileri.MalinCinsiId = nUrunCinsi
         malBilgileri.MalinKodNo = sUrun
-        malBilgileri.MalinNiteligi = nMiktarBirimi_Int
+        malBilgileri.MalinNiteligi = nMalinNiteligi
         malBilgileri.MalinSatisFiyat = Convert.ToDouble(lBirimFiyat)
         malBilgileri.MiktarBirimId = nMiktarBirimi
         malBilgileri.MalinMiktari = Convert.ToDouble(nMiktar)
@@ -767,7 +759,7 @@ Public Class BildirimSorguPresenter
         Dim gidecekYer As New MalinGidecekYerBilgileriDTO()
         ' An empty plate or document number is sent as Nothing rather than as an empty string.
         gidecekYer.AracPlakaNo = If(txt_sPlakaNo.Text = String.Empty, Nothing, txt_sPlakaNo.Text)
-        gidecekYer.GidecekIsyeriId = Convert.ToInt32(nIsyeriID)
+        gidecekYer.GidecekIsyeriId = nIsyeriID
         gidecekYer.GidecekUlkeId = sUlke
         gidecekYer.GidecekYerBeldeId = sBelde
         gidecekYer.GidecekYerIlceId = sIlce
@@ -849,7 +841,7 @@ Public Class BildirimSorguPresenter
             Next
             ' The per-entry lines are shown either way. Only the icon depends on the overall
             ' IslemKodu, which is the same value GetSifatListesi treats as success.
-            If response.IslemKodu = "GTBWSRV0000001" Then
+            If response.IslemKodu = ServiceConstants.Global.ServisIslemBasarili Then
                 MessageBox.Show(StringB.ToString(), "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 MessageBox.Show(StringB.ToString(), "Dikkat", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -869,14 +861,8 @@ Public Class BildirimSorguPresenter
         End With
 
         If ofd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim sFile As String = ofd.FileName.ToString
+            Dim sFile As String = ofd.FileName
 
-            Dim islem_satir_id_text As String
-
-            Dim manualId As Integer
-
-            Dim nSatirSay As Integer = GridView1.SelectedRowsCount
-            Dim SayacB As Integer = 0
             Dim selection As Integer() = GridView1.GetSelectedRows
             Dim dr As DataRow
             Dim dr_kontrol As DataRow
@@ -894,10 +880,7 @@ Public Class BildirimSorguPresenter
 
                 For Each i As Integer In selection
 
-                    manualId = i
-                    islem_satir_id_text = manualId.ToString()
-
-                    dr = GridView1.GetDataRow(CInt(islem_satir_id_text))
+                    dr = GridView1.GetDataRow(i)
 
                     Dim row_gonder As DataRow = ds_Etiket.Tables(0).NewRow()
 
@@ -1004,7 +987,6 @@ Public Class BildirimSorguPresenter
             Cursor.Current = Cursors.Default
         End Try
 
-        Dim StringB As New System.Text.StringBuilder
         If Not response.Sonuc Is Nothing Then
             If response.Sonuc.HataKodu = 0 Then
                 bsBildirimEtiket.DataSource = response.Sonuc.Kunyeler

@@ -45,9 +45,7 @@ Module KeyCode
     Public sDateFormat As String = "DMY"
 
     Function sorgu_sDil(ByVal sOrjinal As String, ByVal sDil As String) As String
-        Dim sData As String
-        sData = sOrjinal
-        Return sData
+        Return sOrjinal
     End Function
     Function sorgu_query(ByVal query As String) As String
         ' With nFirmaNo 100 and nDonemNo 1, "*!F" becomes "F0100" and "!D" becomes "D0001". The
@@ -58,11 +56,9 @@ Module KeyCode
     End Function
     Function sorgula_nSayi(ByVal query As String) As Int64
         Dim myCommand As New SqlClient.SqlCommand
-        Dim myAdapter As New SqlClient.SqlDataAdapter
         Dim myConnection As New SqlClient.SqlConnection(sConnection)
         ' A timeout of 0 lets the command wait without limit.
         myCommand.CommandTimeout = 0
-        myAdapter.SelectCommand = myCommand
         myCommand.CommandText = query
         myCommand.Connection = myConnection
         myConnection.Open()
@@ -79,10 +75,8 @@ Module KeyCode
     End Function
     Function sorgula_decimal(ByVal query As String) As Decimal
         Dim myCommand As New SqlClient.SqlCommand
-        Dim myAdapter As New SqlClient.SqlDataAdapter
         Dim myConnection As New SqlClient.SqlConnection(sConnection)
         myCommand.CommandTimeout = 0
-        myAdapter.SelectCommand = myCommand
         myCommand.CommandText = query
         myCommand.Connection = myConnection
         myConnection.Open()
@@ -96,10 +90,8 @@ Module KeyCode
     End Function
     Function sorgula_String(ByVal query As String) As String
         Dim myCommand As New SqlClient.SqlCommand
-        Dim myAdapter As New SqlClient.SqlDataAdapter
         Dim myConnection As New SqlClient.SqlConnection(sConnection)
         myCommand.CommandTimeout = 0
-        myAdapter.SelectCommand = myCommand
         myCommand.CommandText = query
         myCommand.Connection = myConnection
         myConnection.Open()
@@ -183,7 +175,7 @@ Module KeyCode
         myConnection.Open()
         Dim myData As New DataSet
         Try
-            Dim iReturnValue As Int32 = myAdapter.Fill(myData, sTable)
+            myAdapter.Fill(myData, sTable)
         Finally
             myConnection.Close()
         End Try

@@ -1,5 +1,4 @@
 Imports ELVEDOR.JALTAZO.Bildirim.TestApp.BildirimServiceReference
-Imports System.Text
 
 Public Class TopluKunyePresenter
 
@@ -34,7 +33,6 @@ Public Class TopluKunyePresenter
         Finally
             Cursor.Current = Cursors.Default
         End Try
-        Dim StringBuilder As New StringBuilder
         ' A non-null Sonuc takes priority: HataKodu 0 binds Kunyeler to the grid, replacing
         ' earlier results, and any other code shows code and message.
         If Not response.Sonuc Is Nothing Then

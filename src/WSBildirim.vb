@@ -277,8 +277,6 @@ Public Class WSBildirim
         ' This OLE DB-style string is built from the same values but is not opened here.
         KeyCode.connection = "Provider=SQLOLEDB.1;Persist Security Info=True;User ID=" & sqlLoginName & ";Initial Catalog=" & sqlDatabase & ";Data Source=" & sqlServer & ";Password=" & sqlPassword & ";Current Language=Türkçe;Packet Size=4096;Application Name=BusinessHal"
 
-        Dim comm As New SqlCommand()
-        Dim da As New SqlDataAdapter()
         Dim Connect As New SqlConnection(KeyCode.sConnection)
         Dim durum As Boolean = False
         If Connect.State = ConnectionState.Closed Then

@@ -391,12 +391,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
-        Public ReadOnly Property SelectedRowsCount As Integer
-            Get
-                Return GetSelectedRows().Length
-            End Get
-        End Property
-
         Public Function GetSelectedRows() As Integer()
             If GridControl Is Nothing Then Return New Integer() {}
             Dim rows = GridControl.SelectedCells.Cast(Of DataGridViewCell).Select(Function(c) c.RowIndex).Concat(GridControl.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) r.Index))
